@@ -1,0 +1,48 @@
+Imports System.Data.SqlClient
+
+Public Class DataGridViewMaskedEditCell
+    Inherits DataGridViewTextBoxCell
+
+    Private pColumn As DataGridViewMaskedEditColumn
+
+    ''' <summary>
+    ''' Mask, prompt character and validating type are copied from the owning column each time
+    ''' editing starts. A later change to the column therefore applies on the next edit.
+    ''' </summary>
+    Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As System.Windows.Forms.DataGridViewCellStyle)
+        MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+
+        Me.pColumn = CType(Me.OwningColumn, DataGridViewMaskedEditColumn)
+        Dim ctl As MaskedEditEditingControl = CType(Me.DataGridView.EditingControl, MaskedEditEditingControl)
+        ' A Nothing value is shown as empty text.
+        If Not IsNothing(Me.Value) Then
+            ctl.Text = Me.Value.ToString()
+        Else
+            ctl.Text = ""
+        End If
+
+        ctl.ValidatingType = Me.pColumn.ValidatingType
+        ctl.Mask = Me.pColumn.Mask
+        ctl.PromptChar = Me.pColumn.PromptChar
+    End Sub
+
+    Public Overrides ReadOnly Property EditType() As System.Type
+        Get
+            Return GetType(MaskedEditEditingControl)
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property ValueType() As System.Type
+        Get
+            Return Me.pColumn.ValidatingType
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property DefaultNewRowValue() As Object
+        Get
+            ' New rows start as an empty string, so the mask shows only prompt characters.
+            Return ""
+        End Get
+    End Property
+
+End Class
