@@ -21,7 +21,7 @@ Public Class myDBClass
     Private cTimeFlag As Integer = 0
     Private cStartRec As Integer = 0
     Private cMaxRows As Integer = 0
-    Private cDSN As Boolean = False
+    Private cDSN As Boolean = Environment.OSVersion.Platform <> PlatformID.Win32NT
 
     Private cWebAppPath As String = ""
 
