@@ -4,22 +4,23 @@
 # default printer, and an FTP server on 127.0.0.1 (user briterio, password briterio).
 set -e
 here=$(cd "$(dirname "$0")" && pwd)
+pgbin=$(ls -d /usr/lib/postgresql/*/bin | tail -n 1)
 pgdata=/var/lib/briterio/pgdata
 ftproot=/var/lib/briterio/ftp
 
 if [ ! -s "$pgdata/PG_VERSION" ]; then
   mkdir -p "$pgdata" && chown postgres "$pgdata"
-  runuser -u postgres -- initdb -D "$pgdata" -A trust -U postgres >/dev/null
+  runuser -u postgres -- "$pgbin/initdb" -D "$pgdata" -A trust -U postgres >/dev/null
   echo "datestyle = 'iso, dmy'" >> "$pgdata/postgresql.conf"
 fi
-if ! runuser -u postgres -- pg_ctl -D "$pgdata" status >/dev/null; then
-  runuser -u postgres -- pg_ctl -D "$pgdata" -l "$pgdata/log" -w -o "-c listen_addresses=127.0.0.1 -k /tmp" start >/dev/null
+if ! runuser -u postgres -- "$pgbin/pg_ctl" -D "$pgdata" status >/dev/null; then
+  runuser -u postgres -- "$pgbin/pg_ctl" -D "$pgdata" -l "$pgdata/log" -w -o "-c listen_addresses=127.0.0.1 -p 5433 -k /tmp" start >/dev/null
 fi
 for db in briterio users; do
-  if ! psql -h 127.0.0.1 -U postgres -Atc "select 1 from pg_database where datname='$db'" | grep -q 1; then
-    createdb -h 127.0.0.1 -U postgres "$db"
+  if ! psql -h 127.0.0.1 -p 5433 -U postgres -Atc "select 1 from pg_database where datname='$db'" | grep -q 1; then
+    createdb -h 127.0.0.1 -p 5433 -U postgres "$db"
     schema=schema.sql; [ "$db" = users ] && schema=users.sql
-    psql -q -v ON_ERROR_STOP=1 -h 127.0.0.1 -U postgres -d "$db" -f "$here/001_WindowsApplication1/src/db/$schema" -f "$here/stubs/jet_functions.sql"
+    psql -q -v ON_ERROR_STOP=1 -h 127.0.0.1 -p 5433 -U postgres -d "$db" -f "$here/001_WindowsApplication1/src/db/$schema" -f "$here/stubs/jet_functions.sql"
   fi
 done
 

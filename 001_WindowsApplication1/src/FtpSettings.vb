@@ -1,4 +1,4 @@
-Namespace intuitiveComponents
+Namespace Global.intuitiveComponents
 
     ''' <summary>
     ''' The FTP server, login and paths that the update and database transfers use.

@@ -117,7 +117,6 @@ Public Class agentListReport
             If cFuncs.confirmMsg("Do You Want to Delete Txn : " & id) = True Then
                 Dim myDB As New tordaRio.myDBClass("briterio")
                 Dim i = myDB.insertQuery("delete from agentMaster where id=" & id)
-                Dim j = myDB.insertQuery("delete from studentEducation where studentID=" & id)
                 myDB.close()
                 MsgBox("Transaction Deleted.." & vbCr & "No. OF Agent Record Deleted=" & i, MsgBoxStyle.Information, "Transaction Deletion")
                 refreshGrid()
@@ -170,12 +169,12 @@ Public Class agentListReport
     End Sub
 
     Private Sub DataGridView1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
-        If e.KeyChar >= "A" And e.KeyChar <= "s" Then
+        If e.KeyChar >= "A" And e.KeyChar <= "z" Then
             Dim student As String = e.KeyChar
             Dim currStudent As String
             Dim j As Integer
             ' The last grid row is the blank new-row placeholder, so the loop stops before it.
-            For j = 1 To DataGridView1.RowCount - 2
+            For j = 0 To DataGridView1.RowCount - 2
                 currStudent = DataGridView1.Rows(j).Cells(1).Value
                 currStudent = currStudent.ToUpper
                 If currStudent.Substring(0, 1) = student.ToUpper Then

@@ -160,7 +160,7 @@ Public Class cropPicture
             Me.Close()
             Exit Sub
         End If
-        m_OriginalBm = New Bitmap(imageFilename)
+        m_OriginalBm = New Bitmap(imageFilename.Replace("\"c, System.IO.Path.DirectorySeparatorChar))
         picOriginal.Image = m_OriginalBm
         picOriginal.Visible = True
         picCropped.Visible = True

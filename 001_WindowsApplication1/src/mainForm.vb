@@ -268,15 +268,14 @@ Public Class mainForm
 
         Dim filname As String = ftpSettings.SourceFile
         Dim tmp() As String
-        ' Only the second segment of the path is used, so "C:\data.mdb" gives "data.mdb" but
-        ' "C:\db\data.mdb" gives "db". A path with no backslash throws here, outside the Try.
+        ' The last segment of the path is the file's name, so "C:\db\data.mdb" gives "data.mdb".
         tmp = filname.Split("\"c)
         cf = New tordaRio.FTPclient(ftpSettings.Host, ftpSettings.Username, ftpSettings.Password)
 
 
         Try
             ' The remote file overwrites the local database at the full ftpDBPath.
-            cf.Download(ftpSettings.TargetFolder & tmp(1), ftpSettings.SourceFile, True)
+            cf.Download(ftpSettings.TargetFolder & tmp(tmp.Length - 1), ftpSettings.SourceFile, True)
         Catch ex As Exception
             MsgBox("Internet not connected... ", vbCritical, "Connection Error")
             Exit Sub

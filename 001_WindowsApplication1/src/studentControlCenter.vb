@@ -195,7 +195,7 @@ Public Class StudentControlCenter
         Dim iComObj As New tordaRio.commonFunctions
         If iComObj.confirmMsg("Do You Want To delete  Student Application Record?") Then
             iDBObj = New myDBClass("briterio")
-            iDBObj.insertQuery("delete from studentApplDetail where ID=" & inptID)
+            iDBObj.insertQuery("delete from studentApplDetail where studentID=" & inptID)
             iDBObj.close()
             clearForm()
         End If
@@ -344,8 +344,8 @@ Public Class StudentControlCenter
     Private Sub refreshThumbnails(ByVal inptID As Integer)
         ThumbnailControl1.clearThumbs()
         ThumbnailControl1.UseEditor = True
-        ThumbnailControl1.thumbFolderPath = My.Application.Info.DirectoryPath & "\images\"
-        ThumbnailControl1.FolderPath = My.Application.Info.DirectoryPath & "\images\" & inptID
+        ThumbnailControl1.thumbFolderPath = My.Application.Info.DirectoryPath & "\Images\"
+        ThumbnailControl1.FolderPath = My.Application.Info.DirectoryPath & "\Images\" & inptID
         ThumbnailControl1.GenerateThumbs()
 
     End Sub
@@ -430,7 +430,7 @@ Public Class StudentControlCenter
     Private Function zipFiles(ByVal inptFiles() As String, ByVal inptSilent As Boolean) As Boolean
         Dim iZip As ZipUtility
         Dim iZipfilename As String
-        Dim iZipPath As String = My.Application.Info.DirectoryPath & "\images\"
+        Dim iZipPath As String = My.Application.Info.DirectoryPath & "\Images\"
         iZipfilename = iID & ".zip"
         iZip = New ZipUtility
         Try

@@ -190,12 +190,12 @@ Public Class studentInfoReport
     Private Sub DataGridView1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
         'search grid for match letter 
         Dim strName, strChar As String
-        If e.KeyChar >= "A" And e.KeyChar <= "s" Then
+        If e.KeyChar >= "A" And e.KeyChar <= "z" Then
             Dim i As Integer
             strChar = e.KeyChar
             ' The search stops at the first matching row in grid order, and rows are sorted by
             ' student name.
-            For i = 1 To DataGridView1.RowCount - 2
+            For i = 0 To DataGridView1.RowCount - 2
                 strName = DataGridView1.Rows(i).Cells(1).Value
                 strName = strName.ToUpper
                 ' The name and the key are both upper-cased, so either case of a letter matches.

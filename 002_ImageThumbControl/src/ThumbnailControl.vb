@@ -14,7 +14,8 @@ Public Class ThumbnailControl
             Return _thumbFolderPath
         End Get
         Set(ByVal Value As String)
-            _thumbFolderPath = Value
+            ' Backslashes become this system's separator, so images load off Windows too.
+            _thumbFolderPath = If(Value Is Nothing, Nothing, Value.Replace("\"c, System.IO.Path.DirectorySeparatorChar))
         End Set
     End Property
     Public Property FolderPath() As String
@@ -22,7 +23,7 @@ Public Class ThumbnailControl
             Return _FolderPath
         End Get
         Set(ByVal Value As String)
-            _FolderPath = Value
+            _FolderPath = If(Value Is Nothing, Nothing, Value.Replace("\"c, System.IO.Path.DirectorySeparatorChar))
         End Set
     End Property
 

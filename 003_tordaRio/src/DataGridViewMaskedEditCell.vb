@@ -10,7 +10,9 @@ Public Class DataGridViewMaskedEditCell
     ''' editing starts. A later change to the column therefore applies on the next edit.
     ''' </summary>
     Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As System.Windows.Forms.DataGridViewCellStyle)
-        MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+        ' Mono's text box cell puts a TextBox of its own in as the editing control, so the base
+        ' runs on Windows only.
+        If Environment.OSVersion.Platform = PlatformID.Win32NT Then MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
 
         Me.pColumn = CType(Me.OwningColumn, DataGridViewMaskedEditColumn)
         Dim ctl As MaskedEditEditingControl = CType(Me.DataGridView.EditingControl, MaskedEditEditingControl)
