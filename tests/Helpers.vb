@@ -3,8 +3,8 @@ Imports System.Reflection
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' What the tests share: SQL on the test databases, private members of the forms, and the
-''' message boxes that a job shows, closed as they appear and their texts kept.
+''' What the tests share: SQL on the test database, private members of the forms, the registry
+''' settings, and the windows that a job opens, answered as they appear.
 ''' </summary>
 Module Helpers
 
@@ -21,27 +21,28 @@ Module Helpers
     End Function
 
     Public Function CallPrivate(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
-        Return target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, Type.GetTypeArray(args), Nothing).Invoke(target, args)
+        Return target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, args)
     End Function
 
     ''' <summary>
-    ''' Runs the action while a timer closes every form opened meanwhile that is not a form of the
-    ''' program (a message box or a dialog), first handing a file dialog the file fileForDialog.
-    ''' Returns the titles of the closed windows.
+    ''' Runs the action while a timer answers every window that it opens: a file dialog gets the
+    ''' file fileForDialog, a window with a default button gets it pressed (OK, Yes), any other
+    ''' is closed. Returns the titles of the windows answered.
     ''' </summary>
-    Public Function WithDialogsClosed(ByVal action As Action, Optional ByVal fileForDialog As String = Nothing) As List(Of String)
+    Public Function WithDialogsAnswered(ByVal action As Action, Optional ByVal fileForDialog As String = Nothing) As List(Of String)
         Dim seen As New List(Of String)
+        Dim before As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
         Dim timer As New Timer With {.Interval = 300}
         AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If f.GetType().Assembly Is GetType(WindowsApplication1.mainForm).Assembly Then Continue For
-                                       If f.GetType().Name.Contains("FileDialog") AndAlso fileForDialog IsNot Nothing Then
-                                           Dim box As Control = AllControls(f).First(Function(c) TypeOf c Is ComboBox AndAlso c.Name.ToLower().Contains("filename") OrElse TypeOf c Is ComboBox AndAlso c.Parent Is f)
-                                           box.Text = fileForDialog
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Except(before).ToList()
+                                       seen.Add(f.Text)
+                                       If fileForDialog IsNot Nothing AndAlso f.GetType().Name.Contains("FileDialog") Then
+                                           AllControls(f).OfType(Of ComboBox)().First(Function(c) c.Visible AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileForDialog
                                            fileForDialog = Nothing
+                                       End If
+                                       If f.AcceptButton IsNot Nothing Then
                                            CType(f.AcceptButton, Button).PerformClick()
                                        Else
-                                           seen.Add(f.Text)
                                            f.Close()
                                        End If
                                    Next
@@ -53,6 +54,13 @@ Module Helpers
             timer.Stop()
         End Try
         Return seen
+    End Function
+
+    ''' <summary>The mainForm that the program's forms name, My.Forms.mainForm; it is not shown.</summary>
+    Public Function DefaultMainForm() As WindowsApplication1.mainForm
+        Dim flags As BindingFlags = BindingFlags.Static Or BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+        Dim forms As Object = GetType(WindowsApplication1.mainForm).Assembly.GetType("WindowsApplication1.My.MyProject").GetProperty("Forms", flags).GetValue(Nothing)
+        Return forms.GetType().GetProperty("mainForm", flags).GetValue(forms)
     End Function
 
     Public Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)

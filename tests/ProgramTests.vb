@@ -1,0 +1,100 @@
+Imports System.IO
+Imports WindowsApplication1
+
+Public Class ProgramTests
+
+    <Fact>
+    Public Sub CountriesScreenSavesAddedChangedAndDeletedRows()
+        Sql("insert into countryMaster (CountryName) values ('PtCountry Old'), ('PtCountry Gone')")
+        Dim form As New CountryMasterEntry
+        form.Show()
+        Dim table As briterioDataSet.countryMasterDataTable = form.BriterioDataSet.countryMaster
+        table.AddcountryMasterRow("PtCountry New")
+        table.Cast(Of briterioDataSet.countryMasterRow)().First(Function(r) r.CountryName = "PtCountry Old").CountryName = "PtCountry Renamed"
+        table.Cast(Of briterioDataSet.countryMasterRow)().First(Function(r) r.CountryName = "PtCountry Gone").Delete()
+        form.saveButton.PerformClick()
+        form.Close()
+        Dim db As New tordaRio.myDBClass("briterio")
+        Dim names() As String = db.runQuery("select CountryName from countryMaster where CountryName like 'PtCountry%' order by CountryName")
+        db.close()
+        Assert.Equal({"PtCountry New", "PtCountry Renamed", Nothing}, names.Take(3).ToArray())
+        Sql("delete from countryMaster where CountryName like 'PtCountry%'")
+    End Sub
+
+    <Fact>
+    Public Sub LoginSetsTheUserTypeOnlyForTheRightPassword()
+        Dim users As New tordaRio.myDBClass("users")
+        users.insertQuery("insert into users (username, password, accessLevel) values ('ptadmin', 'secret', 'admin')")
+        Dim label As Label = DefaultMainForm().userTypeLabel
+        label.Text = "Demo"
+        Dim login As New LoginForm
+        login.Show()
+        login.UsernameTextBox.Text = "ptadmin"
+        login.PasswordTextBox.Text = "wrong"
+        Dim shown As List(Of String) = WithDialogsAnswered(Sub() login.OK.PerformClick())
+        Assert.Equal({"Login"}, shown)
+        Assert.Equal("Demo", label.Text)
+        Assert.True(login.Visible)
+        login.PasswordTextBox.Text = "secret"
+        login.OK.PerformClick()
+        Assert.Equal("admin", label.Text)
+        Assert.False(login.Visible)
+        users.insertQuery("delete from users where username='ptadmin'")
+        users.close()
+    End Sub
+
+    <Fact>
+    Public Sub InvalidPassportListHoldsExactlyTheBadNumbers()
+        Sql("insert into studentInfo (studentName, passportNo) values ('PtPass Good', 'A-1234567'), ('PtPass Bad', 'X12'), ('PtPass Blank', NULL), ('PtPass Long', '12345678')")
+        Dim form As New InvalidPassportNoStudentList
+        form.Show()
+        Dim listed = form.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) CStr(r.Cells(1).Value).StartsWith("PtPass")).Select(Function(r) r.Cells(2).Value).ToArray()
+        form.Close()
+        Assert.Equal({"X12", "12345678"}, listed)
+        Sql("delete from studentInfo where studentName like 'PtPass%'")
+    End Sub
+
+    <Fact>
+    Public Sub DatabaseUploadAndDownloadUseTheFileNamedByFtpDBPath()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "ptftp")
+        Directory.CreateDirectory(folder)
+        Dim dbFile As String = Path.Combine(folder, "ptdata.mdb")
+        SetRegistry("ftpHost", "127.0.0.1")
+        SetRegistry("ftpUID", "briterio")
+        SetRegistry("ftpPwd", "briterio")
+        SetRegistry("ftpRemoteDir", "")
+        SetRegistry("ftpDBPath", dbFile.Replace("/", "\"))
+        File.WriteAllText(dbFile, "uploaded")
+        Dim upload As New ftpFiles
+        upload.cAppName = "briterio"
+        upload.Show()
+        Assert.Equal({"File Upload Status"}, WithDialogsAnswered(Sub() upload.uploadButton.PerformClick()))
+        upload.Close()
+
+        File.WriteAllText(dbFile, "local")
+        Dim main As New mainForm
+        Assert.Equal({"File Download Status"}, WithDialogsAnswered(Sub() CallPrivate(main, "DownloadDatabaseToolStripMenuItem_Click", main, EventArgs.Empty)))
+        Assert.Equal("uploaded", File.ReadAllText(dbFile))
+    End Sub
+
+    <Fact>
+    Public Sub SavedContactIsOfferedAsSender()
+        Dim contacts As New addEmailContacts
+        contacts.Show()
+        contacts.BriterioDataSet.contacts.AddcontactsRow("PtContact", "pt@mail.example.com")
+        contacts.saveButton.PerformClick()
+        contacts.Close()
+        Sql("insert into collegeMaster (collegeName, contactEmail1) values ('PtCollege', 'college@mail.example.com')")
+        Dim mail As New sendEmailForm
+        mail.collegeID = CInt(Scalar("select max(ID) from collegeMaster"))
+        mail.Show()
+        Assert.Contains("PtContact", mail.fromCombo.Items.Cast(Of Object)().Select(Function(i) i.ToString()))
+        mail.fromCombo.Text = "PtContact"
+        mail.fromCombo.SelectedItem = "PtContact"
+        Assert.Equal("pt@mail.example.com", mail.emailFromLabel.Text)
+        mail.Close()
+        Sql("delete from contacts where contactName='PtContact'")
+        Sql("delete from collegeMaster where collegeName='PtCollege'")
+    End Sub
+
+End Class
