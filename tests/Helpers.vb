@@ -25,21 +25,16 @@ Module Helpers
     End Function
 
     ''' <summary>
-    ''' Runs the action while a timer answers every window that it opens: a file dialog gets the
-    ''' file fileForDialog, a window with a default button gets it pressed (OK, Yes), any other
-    ''' is closed. Returns the titles of the windows answered.
+    ''' Runs the action while a timer answers every window that it opens: a window with a default
+    ''' button gets it pressed (OK, Yes, Open), any other is closed. Returns their titles.
     ''' </summary>
-    Public Function WithDialogsAnswered(ByVal action As Action, Optional ByVal fileForDialog As String = Nothing) As List(Of String)
+    Public Function WithDialogsAnswered(ByVal action As Action) As List(Of String)
         Dim seen As New List(Of String)
         Dim before As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
         Dim timer As New Timer With {.Interval = 300}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().Except(before).ToList()
                                        seen.Add(f.Text)
-                                       If fileForDialog IsNot Nothing AndAlso f.GetType().Name.Contains("FileDialog") Then
-                                           AllControls(f).OfType(Of ComboBox)().First(Function(c) c.Visible AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileForDialog
-                                           fileForDialog = Nothing
-                                       End If
                                        If f.AcceptButton IsNot Nothing Then
                                            CType(f.AcceptButton, Button).PerformClick()
                                        Else

@@ -78,7 +78,7 @@ Public Class LibraryTests
     <Fact>
     Public Sub StandInFunctionsAnswerTheProgramsQueries()
         Sql("insert into studentInfo (studentName) values ('dbtest Zed')")
-        Dim id As String = Scalar("select max(ID) from studentInfo")
+        Dim id As String = Scalar("select ID from studentInfo where studentName='dbtest Zed'")
         Sql("insert into studentApplDetail (studentID, collegeSession) values (" & id & ", '05/03/2027'), (" & id & ", '20/03/2027')")
         Dim db As New myDBClass("briterio")
         Assert.Equal(id & "*dbtest Zed", db.runQuery("select ID,studentName from studentInfo where UCase(studentName) Like 'DBTEST Z%%'")(0))

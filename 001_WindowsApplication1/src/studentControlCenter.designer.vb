@@ -872,7 +872,6 @@ Partial Class StudentControlCenter
         Me.deleteButton.Text = "&Delete"
         Me.deleteButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         Me.deleteButton.UseVisualStyleBackColor = True
-        Me.deleteButton.Visible = False
         '
         'updateStatusButton
         '
@@ -922,7 +921,6 @@ Partial Class StudentControlCenter
         Me.cropButton.Text = "Crop Selected Image"
         Me.cropButton.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         Me.cropButton.UseVisualStyleBackColor = True
-        Me.cropButton.Visible = False
         '
         'emailButton
         '
