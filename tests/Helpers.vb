@@ -62,6 +62,12 @@ Module Helpers
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
+    Public Function RunTool(ByVal tool As String, ByVal args As String) As String
+        Dim p As Process = Process.Start(New ProcessStartInfo(tool, args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        RunTool = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+    End Function
+
     Public Sub SetRegistry(ByVal key As String, ByVal value As String)
         Dim r As New tordaRio.myRegistry
         r.createIntuitiveKey()

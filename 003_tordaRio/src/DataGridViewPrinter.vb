@@ -35,11 +35,13 @@ Public Class DataGridViewPrinter
     ''' it starts again from the first row, so the same printer serves a preview and a print.
     ''' </summary>
     Public Function DrawDataGridView(ByVal g As Graphics) As Boolean
+        ' The page is drawn in points; page settings are in hundredths of an inch.
         Dim ps As PageSettings = cDoc.DefaultPageSettings
-        Dim left As Single = ps.Margins.Left
-        Dim top As Single = ps.Margins.Top
-        Dim pageWidth As Single = ps.Bounds.Width - ps.Margins.Left - ps.Margins.Right
-        Dim bottom As Single = ps.Bounds.Height - ps.Margins.Bottom
+        g.PageUnit = GraphicsUnit.Point
+        Dim left As Single = ps.Margins.Left * 0.72F
+        Dim top As Single = ps.Margins.Top * 0.72F
+        Dim pageWidth As Single = (ps.Bounds.Width - ps.Margins.Left - ps.Margins.Right) * 0.72F
+        Dim bottom As Single = (ps.Bounds.Height - ps.Margins.Bottom) * 0.72F
         Dim font As Font = cGrid.Font
         Dim boldFont As New Font(font, FontStyle.Bold)
         Dim lineHeight As Single = g.MeasureString("Ag", font).Height + 4
@@ -71,12 +73,12 @@ Public Class DataGridViewPrinter
         Dim y As Single = top
         If cWithTitle Then
             Using titleBrush As New SolidBrush(cTitleColor)
-                g.DrawString(cTitleText, cTitleFont, titleBrush, ps.Margins.Left + (pageWidth - g.MeasureString(cTitleText, cTitleFont).Width) / 2, y)
+                g.DrawString(cTitleText, cTitleFont, titleBrush, ps.Margins.Left * 0.72F + (pageWidth - g.MeasureString(cTitleText, cTitleFont).Width) / 2, y)
             End Using
             y += g.MeasureString(cTitleText, cTitleFont).Height
         End If
         If cCompanyName <> "" Then
-            g.DrawString(cCompanyName, boldFont, Brushes.Black, ps.Margins.Left + (pageWidth - g.MeasureString(cCompanyName, boldFont).Width) / 2, y)
+            g.DrawString(cCompanyName, boldFont, Brushes.Black, ps.Margins.Left * 0.72F + (pageWidth - g.MeasureString(cCompanyName, boldFont).Width) / 2, y)
             y += lineHeight
         End If
 
@@ -105,7 +107,7 @@ Public Class DataGridViewPrinter
 
         If cWithPaging Then
             Dim pageText As String = "Page " & cPageNo
-            g.DrawString(pageText, font, Brushes.Black, ps.Margins.Left + (pageWidth - g.MeasureString(pageText, font).Width) / 2, bottom - lineHeight)
+            g.DrawString(pageText, font, Brushes.Black, ps.Margins.Left * 0.72F + (pageWidth - g.MeasureString(pageText, font).Width) / 2, bottom - lineHeight)
         End If
 
         ' Rows remain unless only the new-row placeholder is left.
