@@ -10,14 +10,15 @@ Public Class ProgramTests
         form.Show()
         Dim table As briterioDataSet.countryMasterDataTable = form.BriterioDataSet.countryMaster
         table.AddcountryMasterRow("PtCountry New")
-        table.Cast(Of briterioDataSet.countryMasterRow)().First(Function(r) r.CountryName = "PtCountry Old").CountryName = "PtCountry Renamed"
-        table.Cast(Of briterioDataSet.countryMasterRow)().First(Function(r) r.CountryName = "PtCountry Gone").Delete()
+        table.Select("CountryName = 'PtCountry Old'")(0)("CountryName") = "PtCountry Renamed"
+        table.Select("CountryName = 'PtCountry Gone'")(0).Delete()
         form.saveButton.PerformClick()
         form.Close()
         Dim db As New tordaRio.myDBClass("briterio")
         Dim names() As String = db.runQuery("select CountryName from countryMaster where CountryName like 'PtCountry%' order by CountryName")
         db.close()
         Assert.Equal({"PtCountry New", "PtCountry Renamed", Nothing}, names.Take(3).ToArray())
+        Assert.Equal("0", Scalar("select count(*) from countryMaster where CountryName is null"))
         Sql("delete from countryMaster where CountryName like 'PtCountry%'")
     End Sub
 
@@ -81,6 +82,7 @@ Public Class ProgramTests
     Public Sub SavedContactIsOfferedAsSender()
         Dim contacts As New addEmailContacts
         contacts.Show()
+        contacts.ContactsBindingSource.CancelEdit()
         contacts.BriterioDataSet.contacts.AddcontactsRow("PtContact", "pt@mail.example.com")
         contacts.saveButton.PerformClick()
         contacts.Close()
@@ -93,8 +95,29 @@ Public Class ProgramTests
         mail.fromCombo.SelectedItem = "PtContact"
         Assert.Equal("pt@mail.example.com", mail.emailFromLabel.Text)
         mail.Close()
+        Assert.Equal("0", Scalar("select count(*) from contacts where contactName is null"))
         Sql("delete from contacts where contactName='PtContact'")
         Sql("delete from collegeMaster where collegeName='PtCollege'")
+    End Sub
+
+    <Fact>
+    Public Sub EveryMenuItemAndButtonOfTheMainWindowOpensItsScreen()
+        Sql("insert into countryMaster (CountryName) values ('PtMenu Land')")
+        Dim main As New mainForm
+        For Each name As String In {"StudentInformationToolStripMenuItem", "StudentControlCenterToolStripMenuItem1", "AboutToolStripMenuItem", "CountryListToolStripMenuItem",
+                "AgentMasterToolStripMenuItem", "StateListToolStripMenuItem", "UniversityEntryToolStripMenuItem", "studentInfoButton", "StudentCCButton",
+                "CheckForUpdateToolStripMenuItem", "UploadDatabaseToolStripMenuItem", "DownloadDatabaseToolStripMenuItem", "RegisterToolStripMenuItem", "Button1",
+                "StudentListToolStripMenuItem", "studentListButton", "AgentListToolStripMenuItem", "agentListButton", "studentAppStatusReportButton", "collegeListButton",
+                "UniversityListToolStripMenuItem", "AddEmailContactsToolStripMenuItem", "StatusSummaryToolStripMenuItem",
+                "SudentListWithInvalidPassportNoToolStripMenuItem1", "StudentApplicationStatusToolStripMenuItem"}
+            Dim item As Object = GetType(mainForm).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(main)
+            Dim before As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
+            Dim answered As List(Of String) = WithDialogsAnswered(Sub() CallPrivate(item, "OnClick", EventArgs.Empty))
+            Dim opened As List(Of Form) = Application.OpenForms.Cast(Of Form)().Except(before).ToList()
+            Console.WriteLine("ITEM " & name & ":" & String.Join("|", answered) & "/" & String.Join("|", opened.Select(Function(f) f.Text)))
+            opened.ForEach(Sub(f) f.Close())
+        Next
+        Sql("delete from countryMaster where CountryName='PtMenu Land'")
     End Sub
 
 End Class

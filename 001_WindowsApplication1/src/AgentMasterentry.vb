@@ -6,6 +6,11 @@ Public Class AgentMasterentry
 
     Private Sub AgentMasterentry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.AgentMasterTableAdapter.Fill(Me.BriterioDataSet.agentMaster)
+        ' Mono's grid shows no rows that arrive after it is bound, and holds a blank new row:
+        ' that row is dropped and the grid bound again.
+        Me.AgentMasterBindingSource.CancelEdit()
+        Me.DataGridView1.DataSource = Nothing
+        Me.DataGridView1.DataSource = Me.AgentMasterBindingSource
 
     End Sub
 

@@ -2,6 +2,11 @@ Public Class CountryMasterEntry
 
     Private Sub CountryMasterEntry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CountryMasterTableAdapter.Fill(Me.BriterioDataSet.countryMaster)
+        ' Mono's grid shows no rows that arrive after it is bound, and holds a blank new row:
+        ' that row is dropped and the grid bound again.
+        Me.CountryMasterBindingSource.CancelEdit()
+        Me.DataGridView1.DataSource = Nothing
+        Me.DataGridView1.DataSource = Me.CountryMasterBindingSource
 
     End Sub
 

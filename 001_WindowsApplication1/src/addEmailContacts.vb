@@ -6,6 +6,11 @@ Public Class addEmailContacts
 
     Private Sub addEmailContacts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ContactsTableAdapter.Fill(Me.BriterioDataSet.contacts)
+        ' Mono's grid shows no rows that arrive after it is bound, and holds a blank new row:
+        ' that row is dropped and the grid bound again.
+        Me.ContactsBindingSource.CancelEdit()
+        Me.DataGridView1.DataSource = Nothing
+        Me.DataGridView1.DataSource = Me.ContactsBindingSource
     End Sub
 
     Private Sub saveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveButton.Click

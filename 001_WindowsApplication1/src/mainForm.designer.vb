@@ -274,14 +274,12 @@ Partial Class mainForm
         Me.UploadDatabaseToolStripMenuItem.Name = "UploadDatabaseToolStripMenuItem"
         Me.UploadDatabaseToolStripMenuItem.Size = New System.Drawing.Size(181, 22)
         Me.UploadDatabaseToolStripMenuItem.Text = "Upload Database"
-        Me.UploadDatabaseToolStripMenuItem.Visible = False
         '
         'DownloadDatabaseToolStripMenuItem
         '
         Me.DownloadDatabaseToolStripMenuItem.Name = "DownloadDatabaseToolStripMenuItem"
         Me.DownloadDatabaseToolStripMenuItem.Size = New System.Drawing.Size(181, 22)
         Me.DownloadDatabaseToolStripMenuItem.Text = "Download Database"
-        Me.DownloadDatabaseToolStripMenuItem.Visible = False
         '
         'RegisterToolStripMenuItem
         '

@@ -304,7 +304,8 @@ Public Class studentInfo
         cityText.Text = ""
         passportNoText.Text = ""
         maleRadio.Checked = True
-        dobDateTimePicker.Text = Now
+        ' Today, or the picker's MaxDate once today is past it, since a later value throws.
+        dobDateTimePicker.Value = If(Today > dobDateTimePicker.MaxDate, dobDateTimePicker.MaxDate, Today)
         emailText.Text = ""
         contactNoText.Text = ""
         ieltsScoreText.Text = "0"

@@ -24,6 +24,8 @@ Public Class summaryStats
         loadFlag = True
         yearCombo.Items.Add("2009")
         yearCombo.Items.Add("2010")
+        ' The current year is the one selected below, so the list must hold it.
+        yearCombo.Items.Add(CStr(Year(Now)))
         yearCombo.Text = Year(Now)
 
         Dim myDB As New myDBClass("briterio")
