@@ -82,8 +82,13 @@ Public Class ProgramTests
     Public Sub SavedContactIsOfferedAsSender()
         Dim contacts As New addEmailContacts
         contacts.Show()
-        contacts.ContactsBindingSource.CancelEdit()
-        contacts.BriterioDataSet.contacts.AddcontactsRow("PtContact", "pt@mail.example.com")
+        Dim grid As DataGridView = contacts.DataGridView1
+        For Each cell As String() In {({"0", "PtContact"}), ({"1", "pt@mail.example.com"})}
+            grid.CurrentCell = grid.Rows(grid.NewRowIndex - CInt(cell(0))).Cells(CInt(cell(0)))
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = cell(1)
+            grid.EndEdit()
+        Next
         contacts.saveButton.PerformClick()
         contacts.Close()
         Sql("insert into collegeMaster (collegeName, contactEmail1) values ('PtCollege', 'college@mail.example.com')")

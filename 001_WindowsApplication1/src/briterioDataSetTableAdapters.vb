@@ -47,6 +47,10 @@ Namespace briterioDataSetTableAdapters
         End Function
 
         Public Function Update(ByVal dataTable As DataTable) As Integer
+            ' Mono's grid adds rows that nobody typed into; they are not saved.
+            For Each row As DataRow In dataTable.Select("", "", DataViewRowState.Added)
+                If row.ItemArray.Skip(1).All(Function(v) v Is DBNull.Value) Then dataTable.Rows.Remove(row)
+            Next
             Return cAdapter.Update(dataTable)
         End Function
 
