@@ -3,6 +3,11 @@ Imports WindowsApplication1
 
 Public Class ProgramTests
 
+    ''' <summary>The program's start makes its registry key, which the screens read; so do the tests.</summary>
+    Public Sub New()
+        SetRegistry("ftpHost", "127.0.0.1")
+    End Sub
+
     <Fact>
     Public Sub CountriesScreenSavesAddedChangedAndDeletedRows()
         Sql("insert into countryMaster (CountryName) values ('PtCountry Old'), ('PtCountry Gone')")
