@@ -58,7 +58,7 @@ Public Class LibraryTests
     End Sub
 
     <Fact>
-    Public Sub MaskedColumnEditsItsCellThroughTheMask()
+    Public Sub MaskedColumnEditsItsCellThroughTheMaskAndKeepsItOnTheNextEdit()
         Dim form As New Form
         Dim grid As New DataGridView With {.Dock = DockStyle.Fill}
         Dim col As New DataGridViewMaskedEditColumn With {.Mask = "00/00/0000", .HeaderText = "Date"}
@@ -70,6 +70,12 @@ Public Class LibraryTests
         Dim editor As MaskedEditEditingControl = Assert.IsType(Of MaskedEditEditingControl)(grid.EditingControl)
         Assert.Equal("00/00/0000", editor.Mask)
         editor.Text = "14122026"
+        Assert.True(grid.EndEdit())
+        Assert.Equal("14/12/2026", grid.Rows(0).Cells(0).Value)
+        ' A second edit of the cell that types nothing keeps the value.
+        grid.CurrentCell = grid.Rows(0).Cells(0)
+        Assert.True(grid.BeginEdit(True))
+        Assert.Equal("14/12/2026", grid.EditingControl.Text)
         Assert.True(grid.EndEdit())
         Assert.Equal("14/12/2026", grid.Rows(0).Cells(0).Value)
         form.Close()

@@ -8,15 +8,30 @@ Public Class ProgramTests
         SetRegistry("ftpHost", "127.0.0.1")
     End Sub
 
+    ''' <summary>Types into a grid cell as a user does: the cell is made current, edited and the edit ended.</summary>
+    Private Sub TypeInto(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As Integer, ByVal text As String)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.EndEdit()
+    End Sub
+
     <Fact>
-    Public Sub CountriesScreenSavesAddedChangedAndDeletedRows()
+    Public Sub CountriesScreenSavesTypedChangedAndDeletedRowsInOneVisit()
         Sql("insert into countryMaster (CountryName) values ('PtCountry Old'), ('PtCountry Gone')")
         Dim form As New CountryMasterEntry
         form.Show()
-        Dim table As briterioDataSet.countryMasterDataTable = form.BriterioDataSet.countryMaster
-        table.AddcountryMasterRow("PtCountry New")
-        table.Select("CountryName = 'PtCountry Old'")(0)("CountryName") = "PtCountry Renamed"
-        table.Select("CountryName = 'PtCountry Gone'")(0).Delete()
+        Dim grid As DataGridView = form.DataGridView1
+        Dim rowOf As Func(Of String, Integer) = Function(name) grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = name).Index
+        TypeInto(grid, grid.Rows.Count - 1, 1, "PtCountry New")
+        TypeInto(grid, grid.Rows.Count - 1, 1, "PtCountry Newer")
+        TypeInto(grid, rowOf("PtCountry Old"), 1, "PtCountry Renamed")
+        grid.CurrentCell = grid.Rows(rowOf("PtCountry Gone")).Cells(1)
+        Assert.Equal({"Confirm dialog"}, WithDialogsAnswered(Sub() form.deleteButton.PerformClick()))
+        form.saveButton.PerformClick()
+        ' A row saved in this visit is then deleted in it.
+        grid.CurrentCell = grid.Rows(rowOf("PtCountry Newer")).Cells(1)
+        WithDialogsAnswered(Sub() form.deleteButton.PerformClick())
         form.saveButton.PerformClick()
         form.Close()
         Dim db As New tordaRio.myDBClass("briterio")
@@ -25,6 +40,28 @@ Public Class ProgramTests
         Assert.Equal({"PtCountry New", "PtCountry Renamed", Nothing}, names.Take(3).ToArray())
         Assert.Equal("0", Scalar("select count(*) from countryMaster where CountryName is null"))
         Sql("delete from countryMaster where CountryName like 'PtCountry%'")
+    End Sub
+
+    <Fact>
+    Public Sub StateListAddsANewStateAfterAModify()
+        Sql("insert into countryMaster (CountryName) values ('PtState Land')")
+        Sql("insert into stateMaster (countryID, StateName) values (" & Scalar("select max(ID) from countryMaster") & ", 'PtState Old')")
+        Dim form As New CountryStateEntry
+        form.Show()
+        form.countryCombo.SelectedIndex = form.countryCombo.Items.IndexOf("PtState Land")
+        form.DataGridView1.CurrentCell = form.DataGridView1.Rows(0).Cells(1)
+        CallPrivate(form, "DataGridView1_DoubleClick", form.DataGridView1, EventArgs.Empty)
+        For Each name As String In {"PtState Renamed", "PtState New"}
+            form.stateText.Text = name
+            WithDialogsAnswered(Sub() form.saveButton.PerformClick())
+        Next
+        form.Close()
+        Dim db As New tordaRio.myDBClass("briterio")
+        Dim names() As String = db.runQuery("select StateName from stateMaster where StateName like 'PtState%' order by StateName")
+        db.close()
+        Assert.Equal({"PtState New", "PtState Renamed", Nothing}, names.Take(3).ToArray())
+        Sql("delete from stateMaster where StateName like 'PtState%'")
+        Sql("delete from countryMaster where CountryName='PtState Land'")
     End Sub
 
     <Fact>
@@ -88,12 +125,9 @@ Public Class ProgramTests
         Dim contacts As New addEmailContacts
         contacts.Show()
         Dim grid As DataGridView = contacts.DataGridView1
-        For Each cell As String() In {({"0", "PtContact"}), ({"1", "pt@mail.example.com"})}
-            grid.CurrentCell = grid.Rows(grid.NewRowIndex - CInt(cell(0))).Cells(CInt(cell(0)))
-            grid.BeginEdit(True)
-            grid.EditingControl.Text = cell(1)
-            grid.EndEdit()
-        Next
+        Dim row As Integer = grid.Rows.Count - 1
+        TypeInto(grid, row, 0, "PtContact")
+        TypeInto(grid, row, 1, "pt@mail.example.com")
         contacts.saveButton.PerformClick()
         contacts.Close()
         Sql("insert into collegeMaster (collegeName, contactEmail1) values ('PtCollege', 'college@mail.example.com')")

@@ -11,7 +11,15 @@ Public Class AgentMasterentry
         Me.AgentMasterBindingSource.CancelEdit()
         Me.DataGridView1.DataSource = Nothing
         Me.DataGridView1.DataSource = Me.AgentMasterBindingSource
+        ' Mono loses rows typed into the grid's own new row: the screen keeps a blank row at the
+        ' end to type in instead, and adds the next one when the last row is edited.
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.BriterioDataSet.agentMaster.Rows.Add()
 
+    End Sub
+
+    Private Sub DataGridView1_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles DataGridView1.CellBeginEdit
+        If e.RowIndex = DataGridView1.Rows.Count - 1 Then Me.BriterioDataSet.agentMaster.Rows.Add()
     End Sub
 
     Private Sub saveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveButton.Click
@@ -29,7 +37,7 @@ Public Class AgentMasterentry
         Dim mResult As MsgBoxResult
         mResult = MsgBox("Are You Sure that you Want to delete the Row?", MsgBoxStyle.YesNo, "Confirm dialog")
         If mResult = MsgBoxResult.Yes Then
-            DataGridView1.Rows.RemoveAt(DataGridView1.CurrentRow.Index)
+            AgentMasterBindingSource.RemoveCurrent()
         End If
     End Sub
 

@@ -7,7 +7,15 @@ Public Class CountryMasterEntry
         Me.CountryMasterBindingSource.CancelEdit()
         Me.DataGridView1.DataSource = Nothing
         Me.DataGridView1.DataSource = Me.CountryMasterBindingSource
+        ' Mono loses rows typed into the grid's own new row: the screen keeps a blank row at the
+        ' end to type in instead, and adds the next one when the last row is edited.
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.BriterioDataSet.countryMaster.Rows.Add()
 
+    End Sub
+
+    Private Sub DataGridView1_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles DataGridView1.CellBeginEdit
+        If e.RowIndex = DataGridView1.Rows.Count - 1 Then Me.BriterioDataSet.countryMaster.Rows.Add()
     End Sub
 
     Private Sub saveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveButton.Click
@@ -28,7 +36,7 @@ Public Class CountryMasterEntry
             If DataGridView1.CurrentRow IsNot Nothing AndAlso Not DataGridView1.CurrentRow.IsNewRow Then
                 ' This only marks the row deleted in the dataset; the database row is removed when
                 ' Save runs Update.
-                DataGridView1.Rows.RemoveAt(DataGridView1.CurrentRow.Index)
+                CountryMasterBindingSource.RemoveCurrent()
             End If
         End If
 

@@ -37,6 +37,7 @@ Public Class CountryStateEntry
         myDb.close()
         Me.refreshDGV()
         stateText.Text = ""
+        saveButton.Text = "Save"
     End Sub
 
     Private Sub CountryStateEntry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -9,7 +9,7 @@ Namespace briterioDataSetTableAdapters
     Public Class odbcTableAdapter
         Inherits System.ComponentModel.Component
 
-        Private cAdapter As New OdbcDataAdapter
+        Private WithEvents cAdapter As New OdbcDataAdapter
         Private cClearBeforeFill As Boolean = True
 
         Protected Sub New(ByVal tableName As String, ByVal ParamArray columns() As String)
@@ -43,16 +43,24 @@ Namespace briterioDataSetTableAdapters
 
         Public Function Fill(ByVal dataTable As DataTable) As Integer
             If cClearBeforeFill Then dataTable.Clear()
+            ' New rows count down from -1 until Update gives them the database's ID.
+            dataTable.Columns("ID").AutoIncrementSeed = -1
+            dataTable.Columns("ID").AutoIncrementStep = -1
             Return cAdapter.Fill(dataTable)
         End Function
 
         Public Function Update(ByVal dataTable As DataTable) As Integer
-            ' Mono's grid adds rows that nobody typed into; they are not saved.
-            For Each row As DataRow In dataTable.Select("", "", DataViewRowState.Added)
-                If row.ItemArray.Skip(1).All(Function(v) v Is DBNull.Value) Then dataTable.Rows.Remove(row)
-            Next
-            Return cAdapter.Update(dataTable)
+            ' Added rows that nobody typed into (the screens' row to type in) stay unsaved.
+            Dim changed() As DataRow = dataTable.Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted)
+            Return cAdapter.Update(changed.Where(Function(r) r.RowState <> DataRowState.Added OrElse r.ItemArray.Skip(1).Any(Function(v) v IsNot DBNull.Value)).ToArray())
         End Function
+
+        ''' <summary>A saved row takes the ID that the database gave it, so that a later change or delete finds it.</summary>
+        Private Sub cAdapter_RowUpdated(ByVal sender As Object, ByVal e As OdbcRowUpdatedEventArgs) Handles cAdapter.RowUpdated
+            If e.StatementType = StatementType.Insert AndAlso e.Status = UpdateStatus.Continue Then
+                e.Row("ID") = New OdbcCommand("SELECT lastval()", e.Command.Connection).ExecuteScalar()
+            End If
+        End Sub
 
     End Class
 

@@ -16,6 +16,10 @@ Public Class DataGridViewMaskedEditCell
 
         Me.pColumn = CType(Me.OwningColumn, DataGridViewMaskedEditColumn)
         Dim ctl As MaskedEditEditingControl = CType(Me.DataGridView.EditingControl, MaskedEditEditingControl)
+        ' The text is set after the mask, whose setter drops it under Mono.
+        ctl.ValidatingType = Me.pColumn.ValidatingType
+        ctl.Mask = Me.pColumn.Mask
+        ctl.PromptChar = Me.pColumn.PromptChar
         ' A Nothing value is shown as empty text.
         If Not IsNothing(Me.Value) Then
             ctl.Text = Me.Value.ToString()
@@ -23,9 +27,6 @@ Public Class DataGridViewMaskedEditCell
             ctl.Text = ""
         End If
 
-        ctl.ValidatingType = Me.pColumn.ValidatingType
-        ctl.Mask = Me.pColumn.Mask
-        ctl.PromptChar = Me.pColumn.PromptChar
     End Sub
 
     Public Overrides ReadOnly Property EditType() As System.Type
