@@ -68,6 +68,14 @@ Module Helpers
         p.WaitForExit()
     End Function
 
+    ''' <summary>Types into a grid cell as a user does: the cell is made current, edited and the edit ended.</summary>
+    Public Sub TypeInto(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As Integer, ByVal text As String)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.EndEdit()
+    End Sub
+
     Public Sub SetRegistry(ByVal key As String, ByVal value As String)
         Dim r As New tordaRio.myRegistry
         r.createIntuitiveKey()

@@ -8,14 +8,6 @@ Public Class ProgramTests
         SetRegistry("ftpHost", "127.0.0.1")
     End Sub
 
-    ''' <summary>Types into a grid cell as a user does: the cell is made current, edited and the edit ended.</summary>
-    Private Sub TypeInto(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As Integer, ByVal text As String)
-        grid.CurrentCell = grid.Rows(row).Cells(column)
-        grid.BeginEdit(True)
-        grid.EditingControl.Text = text
-        grid.EndEdit()
-    End Sub
-
     <Fact>
     Public Sub CountriesScreenSavesTypedChangedAndDeletedRowsInOneVisit()
         Sql("insert into countryMaster (CountryName) values ('PtCountry Old'), ('PtCountry Gone')")

@@ -46,8 +46,8 @@ Public Class StudentControlCenter
             studentNameComboBox.Enabled = False
         Else
             studentNameComboBox.Text = ""
+            ieltsScoreText.Text = 0
         End If
-        ieltsScoreText.Text = 0
         updateStatusButton.Enabled = False
         iDBObj.close()
 
@@ -550,7 +550,6 @@ Public Class StudentControlCenter
         readStatus(iID)
         refreshScanGrid(iID)
         refreshThumbnails(iID)
-        saveButton.Text = "Update"
         saveButton.Enabled = True
     End Sub
 

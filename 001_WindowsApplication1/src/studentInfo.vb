@@ -314,6 +314,7 @@ Public Class studentInfo
         photoText.Text = ""
         iselFromLookup = False
         SImage.Image = Nothing
+        DataGridView1.Rows.Clear()
         addBlankRowsToGrid()
     End Sub
 

@@ -224,6 +224,8 @@ Public Class myDBClass
 
     'Close database
     Public Sub close()
+        ' A connection that was never opened is left alone.
+        If Not connectionFlag Then Exit Sub
         ' Closes whichever connection matches cDSN, so cDSN must not change between Open and
         ' close.
         If cDSN Then
