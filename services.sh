@@ -1,7 +1,8 @@
 #!/usr/bin/env bash
 # Brings up what the program and its tests talk to, each only if it is not running yet:
 # PostgreSQL on 127.0.0.1 with the briterio and users databases, the CUPS-PDF printer as the
-# default printer, and an FTP server on 127.0.0.1 (user briterio, password briterio).
+# default printer, an FTP server on 127.0.0.1 (user briterio, password briterio), and an SMTP
+# server on 127.0.0.1:25 that writes each mail it receives to /var/lib/briterio/smtp.log.
 set -e
 here=$(cd "$(dirname "$0")" && pwd)
 pgbin=$(ls -d /usr/lib/postgresql/*/bin | tail -n 1)
@@ -33,4 +34,9 @@ mkdir -p "$ftproot"
 if ! pgrep -f "pyftpdlib -i 127.0.0.1" >/dev/null; then
   nohup /usr/bin/python3 -m pyftpdlib -i 127.0.0.1 -p 21 -w -u briterio -P briterio -d "$ftproot" >/var/lib/briterio/ftp.log 2>&1 &
   for i in $(seq 20); do (exec 3<>/dev/tcp/127.0.0.1/21) 2>/dev/null && break; sleep 0.5; done
+fi
+
+if ! pgrep -f "smtpd -n -c DebuggingServer" >/dev/null; then
+  nohup /usr/bin/python3 -u -W ignore -m smtpd -n -c DebuggingServer 127.0.0.1:25 >>/var/lib/briterio/smtp.log 2>&1 &
+  for i in $(seq 20); do (exec 3<>/dev/tcp/127.0.0.1/25) 2>/dev/null && break; sleep 0.5; done
 fi

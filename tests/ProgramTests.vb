@@ -113,7 +113,15 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub SavedContactIsOfferedAsSender()
+    Public Sub MailFromASavedContactReachesTheServerWithTheStudentsZip()
+        Dim cleanUp As Action = Sub()
+                                    Sql("delete from contacts where contactName='PtContact'")
+                                    Sql("delete from collegeMaster where collegeName='PtCollege'")
+                                    Sql("delete from studentInfo where ID=900005")
+                                End Sub
+        cleanUp()
+        SetRegistry("emailHost", "127.0.0.1")
+        SetRegistry("emailPwd", "secret")
         Dim contacts As New addEmailContacts
         contacts.Show()
         Dim grid As DataGridView = contacts.DataGridView1
@@ -122,18 +130,38 @@ Public Class ProgramTests
         TypeInto(grid, row, 1, "pt@mail.example.com")
         contacts.saveButton.PerformClick()
         contacts.Close()
-        Sql("insert into collegeMaster (collegeName, contactEmail1) values ('PtCollege', 'college@mail.example.com')")
+        Sql("insert into collegeMaster (collegeName, contactEmail1, contactEmail2) values ('PtCollege', 'college@mail.example.com', 'dean@mail.example.com')")
+        Sql("insert into studentInfo (ID, studentName) values (900005, 'PtMail Student')")
+        Dim zip As String = Path.Combine(Path.GetDirectoryName(GetType(sendEmailForm).Assembly.Location), "Images", "900005.zip")
+        Directory.CreateDirectory(Path.GetDirectoryName(zip))
+        File.WriteAllText(zip, "zipped scans")
+        Dim log As String = "/var/lib/briterio/smtp.log"
+        Dim before As Long = New FileInfo(log).Length
+
         Dim mail As New sendEmailForm
         mail.collegeID = CInt(Scalar("select max(ID) from collegeMaster"))
+        mail.studentID = 900005
         mail.Show()
         Assert.Contains("PtContact", mail.fromCombo.Items.Cast(Of Object)().Select(Function(i) i.ToString()))
-        mail.fromCombo.Text = "PtContact"
         mail.fromCombo.SelectedItem = "PtContact"
         Assert.Equal("pt@mail.example.com", mail.emailFromLabel.Text)
-        mail.Close()
+        Assert.Equal({"Email Notification"}, WithDialogsAnswered(Sub() mail.sendEmailButton.PerformClick()))
+        Dim received As String = ""
+        For i As Integer = 1 To 20
+            Threading.Thread.Sleep(250)
+            Using reader As New StreamReader(New FileStream(log, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+                reader.BaseStream.Seek(before, SeekOrigin.Begin)
+                received = reader.ReadToEnd()
+            End Using
+            If received.Contains("END MESSAGE") Then Exit For
+        Next
+        For Each expected As String In {"From: ""PtContact"" <pt@mail.example.com>", "To: college@mail.example.com", "Cc: dean@mail.example.com",
+                "Subject: Please find attached Documents for PtMail Student", "900005.zip", Convert.ToBase64String(Text.Encoding.ASCII.GetBytes("zipped scans"))}
+            Assert.Contains(expected, received)
+        Next
         Assert.Equal("0", Scalar("select count(*) from contacts where contactName is null"))
-        Sql("delete from contacts where contactName='PtContact'")
-        Sql("delete from collegeMaster where collegeName='PtCollege'")
+        cleanUp()
+        File.Delete(zip)
     End Sub
 
     <Fact>

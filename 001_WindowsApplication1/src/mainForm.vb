@@ -238,6 +238,9 @@ Public Class mainForm
         Else
             MsgBox("This Product Is Expired Please Contact Vendor for the License", MsgBoxStyle.Exclamation, "Product Trial Expired")
             Me.Close()
+            ' Under Mono, Application.Run throws on a main form closed in its Load: the program
+            ' ends here.
+            End
         End If
     End Sub
 

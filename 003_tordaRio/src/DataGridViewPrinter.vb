@@ -28,6 +28,9 @@ Public Class DataGridViewPrinter
         cTitleFont = inptTitleFont
         cTitleColor = inptTitleColor
         cWithPaging = inptWithPaging
+        ' Mono's preview leaves its own print controller on the document, with which a later
+        ' Print makes no pages; .NET puts the standard one back, and so does this.
+        cDoc.PrintController = New StandardPrintController
     End Sub
 
     ''' <summary>
@@ -72,10 +75,12 @@ Public Class DataGridViewPrinter
         cPageNo += 1
         Dim y As Single = top
         If cWithTitle Then
-            Using titleBrush As New SolidBrush(cTitleColor)
-                g.DrawString(cTitleText, cTitleFont, titleBrush, ps.Margins.Left * 0.72F + (pageWidth - g.MeasureString(cTitleText, cTitleFont).Width) / 2, y)
+            ' A title wider than the page wraps, each line centred.
+            Dim titleBox As New RectangleF(ps.Margins.Left * 0.72F, y, pageWidth, g.MeasureString(cTitleText, cTitleFont, CInt(pageWidth)).Height)
+            Using titleBrush As New SolidBrush(cTitleColor), centred As New StringFormat With {.Alignment = StringAlignment.Center}
+                g.DrawString(cTitleText, cTitleFont, titleBrush, titleBox, centred)
             End Using
-            y += g.MeasureString(cTitleText, cTitleFont).Height
+            y += titleBox.Height
         End If
         If cCompanyName <> "" Then
             g.DrawString(cCompanyName, boldFont, Brushes.Black, ps.Margins.Left * 0.72F + (pageWidth - g.MeasureString(cCompanyName, boldFont).Width) / 2, y)
