@@ -26,7 +26,6 @@ Public Class DataGridViewMaskedEditCell
         Else
             ctl.Text = ""
         End If
-
     End Sub
 
     Public Overrides ReadOnly Property EditType() As System.Type
