@@ -2,20 +2,9 @@ Public Class CountryMasterEntry
 
     Private Sub CountryMasterEntry_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CountryMasterTableAdapter.Fill(Me.BriterioDataSet.countryMaster)
-        ' Mono's grid shows no rows that arrive after it is bound, and holds a blank new row:
-        ' that row is dropped and the grid bound again.
-        Me.CountryMasterBindingSource.CancelEdit()
-        Me.DataGridView1.DataSource = Nothing
-        Me.DataGridView1.DataSource = Me.CountryMasterBindingSource
-        ' Mono loses rows typed into the grid's own new row: the screen keeps a blank row at the
-        ' end to type in instead, and adds the next one when the last row is edited.
-        Me.DataGridView1.AllowUserToAddRows = False
-        Me.BriterioDataSet.countryMaster.Rows.Add()
+        Dim fc As New briterioCommonFunctions
+        fc.bindMasterGrid(Me.DataGridView1, Me.CountryMasterBindingSource, Me.BriterioDataSet.countryMaster)
 
-    End Sub
-
-    Private Sub DataGridView1_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles DataGridView1.CellBeginEdit
-        If e.RowIndex = DataGridView1.Rows.Count - 1 Then Me.BriterioDataSet.countryMaster.Rows.Add()
     End Sub
 
     Private Sub saveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveButton.Click

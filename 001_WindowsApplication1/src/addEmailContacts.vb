@@ -6,19 +6,8 @@ Public Class addEmailContacts
 
     Private Sub addEmailContacts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ContactsTableAdapter.Fill(Me.BriterioDataSet.contacts)
-        ' Mono's grid shows no rows that arrive after it is bound, and holds a blank new row:
-        ' that row is dropped and the grid bound again.
-        Me.ContactsBindingSource.CancelEdit()
-        Me.DataGridView1.DataSource = Nothing
-        Me.DataGridView1.DataSource = Me.ContactsBindingSource
-        ' Mono loses rows typed into the grid's own new row: the screen keeps a blank row at the
-        ' end to type in instead, and adds the next one when the last row is edited.
-        Me.DataGridView1.AllowUserToAddRows = False
-        Me.BriterioDataSet.contacts.Rows.Add()
-    End Sub
-
-    Private Sub DataGridView1_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles DataGridView1.CellBeginEdit
-        If e.RowIndex = DataGridView1.Rows.Count - 1 Then Me.BriterioDataSet.contacts.Rows.Add()
+        Dim fc As New briterioCommonFunctions
+        fc.bindMasterGrid(Me.DataGridView1, Me.ContactsBindingSource, Me.BriterioDataSet.contacts)
     End Sub
 
     Private Sub saveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveButton.Click
@@ -31,9 +20,7 @@ Public Class addEmailContacts
 
     Private Sub deleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles deleteButton.Click
         If MsgBox("Are You Sure that you Want to delete the Row?", MsgBoxStyle.YesNo, "Confirm dialog") = MsgBoxResult.Yes Then
-            If DataGridView1.CurrentRow IsNot Nothing AndAlso Not DataGridView1.CurrentRow.IsNewRow Then
-                ContactsBindingSource.RemoveCurrent()
-            End If
+            ContactsBindingSource.RemoveCurrent()
         End If
     End Sub
 

@@ -59,4 +59,21 @@ Public Class briterioCommonFunctions
     End Function
 
 
+    ''' <summary>
+    ''' Binds a master screen's grid to its table once the table is filled. Mono's grid shows no rows
+    ''' that arrive after it is bound, and loses rows typed into its own new row: the grid is bound
+    ''' again, without the blank new row Mono left in the binding source, and keeps a blank row of the
+    ''' table at the end to type in instead. Editing the last row adds the next one.
+    ''' </summary>
+    Public Sub bindMasterGrid(ByVal inptGrid As DataGridView, ByVal inptSource As BindingSource, ByVal inptTable As DataTable)
+        inptSource.CancelEdit()
+        inptGrid.DataSource = Nothing
+        inptGrid.DataSource = inptSource
+        inptGrid.AllowUserToAddRows = False
+        inptTable.Rows.Add()
+        AddHandler inptGrid.CellBeginEdit, Sub(sender As Object, e As DataGridViewCellCancelEventArgs)
+                                               If e.RowIndex = inptGrid.Rows.Count - 1 Then inptTable.Rows.Add()
+                                           End Sub
+    End Sub
+
 End Class
