@@ -14,6 +14,9 @@ Public Class LibraryTests
         Assert.Null(rows(1))
         Assert.Equal("DbTest Agent* *Pune", db.getSingleRow("select AgentName, Address1, city from agentMaster where ID=" & id))
         Assert.Equal("", db.getStringFld("select city from agentMaster where ID=-1"))
+        db.SetStartRec = 1
+        Assert.Equal({"2", "3", Nothing}, db.runQuery("select n from generate_series(1, 3) n").Take(3).ToArray())
+        db.SetStartRec = 0
         db.insertQuery("delete from agentMaster where AgentName='DbTest Agent'")
         db.close()
     End Sub
@@ -53,6 +56,17 @@ Public Class LibraryTests
         Assert.False(cf.IsValidPassportNo("AB1234567"))
         Assert.False(cf.IsValidPassportNo("123456"))
         Assert.Equal("05-03-2001", cf.formatDate("05/03/2001", "indian", "dd-MM-yyyy"))
+        ' A month-first culture whose pattern is not zero-padded.
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Try
+            Assert.Equal("05-03-2001", cf.formatDate("05/03/2001", "indian", "dd-MM-yyyy"))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        ' Mail that cannot be sent is reported to the caller.
+        Assert.ThrowsAny(Of Exception)(Sub() cf.sendEmail("ann@mail.example.com", "bob@mail.example.com", "Subject", "Message"))
+        Assert.ThrowsAny(Of Exception)(Sub() cf.sendEmail({"ann@mail.example.com"}, "bob@mail.example.com", "Subject", "Message"))
         Assert.Equal("Acme Ltd", cf.decrypt64(cf.encrypt64("Acme Ltd")))
         Assert.Equal("QWNtZQ==", cf.encrypt64("Acme"))
     End Sub
@@ -65,6 +79,7 @@ Public Class LibraryTests
         grid.Columns.Add(col)
         form.Controls.Add(grid)
         form.Show()
+        Assert.Equal(GetType(String), grid.Rows(0).Cells(0).ValueType)
         grid.CurrentCell = grid.Rows(0).Cells(0)
         Assert.True(grid.BeginEdit(True))
         Dim editor As MaskedEditEditingControl = Assert.IsType(Of MaskedEditEditingControl)(grid.EditingControl)

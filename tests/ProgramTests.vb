@@ -35,6 +35,30 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
+    Public Sub CollegeModifyStoresTheCommissionAsANumberAndWantsACollege()
+        Sql("insert into countryMaster (CountryName) values ('PtCollege Land')")
+        Dim country As String = Scalar("select max(ID) from countryMaster")
+        Sql("insert into stateMaster (countryID, StateName) values (" & country & ", 'PtCollege Empty'), (" & country & ", 'PtCollege State')")
+        Sql("insert into collegeMaster (stateID, collegeName, commission) values (" & Scalar("select max(ID) from stateMaster") & ", 'PtCollege One', 5)")
+        Dim form As New StateCollegeEntry
+        WithDialogsAnswered(Sub() form.Show())
+        form.countryCombo.SelectedIndex = form.countryCombo.FindStringExact("PtCollege Land")
+        form.stateCombo.SelectedIndex = form.stateCombo.FindStringExact("PtCollege Empty")
+        ' A state with no college: Modify has no row to read.
+        form.modifyButton.PerformClick()
+        form.stateCombo.SelectedIndex = form.stateCombo.FindStringExact("PtCollege State")
+        form.DataGridView1.CurrentCell = form.DataGridView1.Rows(0).Cells(1)
+        form.modifyButton.PerformClick()
+        form.CommissionText.Text = "7.5%"
+        WithDialogsAnswered(Sub() form.saveButton.PerformClick())
+        form.Close()
+        Assert.Equal("7.5", Scalar("select commission from collegeMaster where collegeName='PtCollege One'"))
+        Sql("delete from collegeMaster where collegeName='PtCollege One'")
+        Sql("delete from stateMaster where StateName like 'PtCollege%'")
+        Sql("delete from countryMaster where CountryName='PtCollege Land'")
+    End Sub
+
+    <Fact>
     Public Sub StateListAddsANewStateAfterAModify()
         Sql("insert into countryMaster (CountryName) values ('PtState Land')")
         Sql("insert into stateMaster (countryID, StateName) values (" & Scalar("select max(ID) from countryMaster") & ", 'PtState Old')")

@@ -13,9 +13,9 @@ Public Class AgentMasterentry
 
     Private Sub saveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveButton.Click
         Me.Validate()
+        Me.AgentMasterBindingSource.EndEdit()
 
         If Me.BriterioDataSet.HasChanges Then
-            Me.AgentMasterBindingSource.EndEdit()
             Me.AgentMasterTableAdapter.Update(BriterioDataSet.agentMaster)
 
         End If

@@ -8,10 +8,10 @@ Public Class CountryMasterEntry
     End Sub
 
     Private Sub saveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveButton.Click
-        ' Validate commits an open cell edit so HasChanges sees it.
+        ' Validate commits an open cell edit and EndEdit the row's, so HasChanges sees them.
         Me.Validate()
+        CountryMasterBindingSource.EndEdit()
         If (BriterioDataSet.HasChanges) Then
-            CountryMasterBindingSource.EndEdit()
             CountryMasterTableAdapter.Update(BriterioDataSet.countryMaster)
         End If
 

@@ -103,9 +103,10 @@ Public Class StateCollegeEntry
             strSQL = strSQL & sqlText(address1Text.Text) & "','"
             strSQL = strSQL & sqlText(address2Text.Text) & "',"
             ' Val reads only the leading number and turns anything else into 0, so "7.5%" saves as
-            ' 7.5 and "abc" as 0. The invariant culture keeps '.' as the decimal mark in the SQL
-            ' text whatever the user's locale.
-            strSQL = strSQL & Val(CommissionText.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ")"
+            ' 7.5 and "abc" as 0; the percent sign is dropped first, as Val takes it for a type
+            ' character. The invariant culture keeps '.' as the decimal mark in the SQL text
+            ' whatever the user's locale.
+            strSQL = strSQL & Val(CommissionText.Text.Replace("%", "")).ToString(System.Globalization.CultureInfo.InvariantCulture) & ")"
             s = "Record Inserted Successfully......"
         Else
             strSQL = "update collegeMaster set stateID=" & c.getIDOfSelectedItem(stateCombo) & ","
@@ -118,7 +119,7 @@ Public Class StateCollegeEntry
             strSQL = strSQL & "contactEmail5='" & sqlText(email5Text.Text) & "',"
             strSQL = strSQL & "address1='" & sqlText(address1Text.Text) & "',"
             strSQL = strSQL & "address2='" & sqlText(address2Text.Text) & "',"
-            strSQL = strSQL & "commission='" & sqlText(CommissionText.Text) & "'"
+            strSQL = strSQL & "commission=" & Val(CommissionText.Text.Replace("%", "")).ToString(System.Globalization.CultureInfo.InvariantCulture)
             ' iID must still hold the id loaded by readData, as the update targets that row alone.
             strSQL = strSQL & " where ID=" & iID
         End If
@@ -151,6 +152,8 @@ Public Class StateCollegeEntry
     End Function
 
     Private Sub modifyButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles modifyButton.Click
+        ' A state with no colleges leaves the grid without a current row.
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         modifyButton.Enabled = False
         ' Cell 0 holds collegeMaster.id because the grid query lists id first; it shows under the
         ' "SNo." header.
@@ -233,6 +236,7 @@ Public Class StateCollegeEntry
     End Sub
 
     Private Sub DataGridView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.DoubleClick
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         modifyButton.Enabled = False
         iID = DataGridView1.CurrentRow.Cells(0).Value
         readData()

@@ -12,8 +12,8 @@ Public Class addEmailContacts
 
     Private Sub saveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveButton.Click
         Me.Validate()
+        ContactsBindingSource.EndEdit()
         If BriterioDataSet.HasChanges Then
-            ContactsBindingSource.EndEdit()
             ContactsTableAdapter.Update(BriterioDataSet.contacts)
         End If
     End Sub

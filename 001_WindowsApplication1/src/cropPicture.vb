@@ -85,8 +85,10 @@ Public Class cropPicture
             gr.DrawRectangle(Pens.Red, rect)
         End Using
 
-        ' Display the result.
+        ' Display the result, and free the marked copy shown before it.
+        Dim shown As Image = picOriginal.Image
         picOriginal.Image = bm
+        If shown IsNot m_OriginalBm Then shown.Dispose()
     End Sub
 
     Private Sub picOriginal_MouseUp(ByVal sender As Object, _

@@ -78,7 +78,8 @@ Public Class sendEmailForm
             smtp.UseDefaultCredentials = False
             ' The timeout is in milliseconds, so 400000 is 400 seconds.
             smtp.Timeout = 400000
-            smtp.Credentials = New System.Net.NetworkCredential(CStr(hoste), CStr(password))
+            ' The sender's address is the login on the mail server.
+            smtp.Credentials = New System.Net.NetworkCredential(frommal, CStr(password))
             smtp.Port = 25
             smtp.Send(message)
 

@@ -242,15 +242,18 @@ Public Class studentApplStatusReport
             Exit Sub
         End If
         ' The index is captured before the dialog because refreshGrid clears and rebuilds every
-        ' row. Selection is then restored by position, not by student ID.
+        ' row. Selection is then restored by position, not by student ID, while that position
+        ' still exists: a modified student can leave the filtered list.
         Dim vindex As Integer = DataGridView1.CurrentRow.Index
         Dim fm As New StudentControlCenter
         fm.iID = DataGridView1.CurrentRow.Cells(0).Value
         fm.modifyFlag = True
         fm.ShowDialog()
         refreshGrid()
-        DataGridView1.Rows(vindex).Selected = True
-        DataGridView1.CurrentCell = DataGridView1.Rows(vindex).Cells(0)
+        If vindex < DataGridView1.Rows.Count Then
+            DataGridView1.Rows(vindex).Selected = True
+            DataGridView1.CurrentCell = DataGridView1.Rows(vindex).Cells(0)
+        End If
     End Sub
 
     Private Sub visaStatusComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles visaStatusComboBox.SelectedIndexChanged

@@ -257,7 +257,8 @@ Public Class StudentControlCenter
     End Function
 
     Private Sub deleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles deleteButton.Click
-        deleteStudent(Me.IDText.Text)
+        ' Val reads an empty ID box, as after clearForm, as 0, which matches no application.
+        deleteStudent(Val(Me.IDText.Text))
 
     End Sub
 

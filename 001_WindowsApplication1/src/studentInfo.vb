@@ -281,7 +281,8 @@ Public Class studentInfo
             expText.Text = recInfo(12)
             photoText.Text = recInfo(13)
             ' The photo loads only for a non-empty path that exists; photoText keeps the path
-            ' either way.
+            ' either way. A student without one shows none.
+            SImage.Image = Nothing
             If Trim(recInfo(13)) <> "" Then
                 If File.Exists(recInfo(13)) Then
                     Dim newImage As Image = Image.FromFile(recInfo(13))

@@ -95,8 +95,10 @@ Public Class ThumbnailControl
                         End If
                     Else
                         ' The abort delegate and IntPtr are required by the GetThumbnailImage
-                        ' signature.
-                        mypicturebox.Image = System.Drawing.Image.FromFile(ImgPath(k)).GetThumbnailImage(72, 80, New Image.GetThumbnailImageAbort(AddressOf ThumbNailAbort), callbackData)
+                        ' signature. The full-size image is released once its thumbnail is made.
+                        Using fullImage As Image = System.Drawing.Image.FromFile(ImgPath(k))
+                            mypicturebox.Image = fullImage.GetThumbnailImage(72, 80, New Image.GetThumbnailImageAbort(AddressOf ThumbNailAbort), callbackData)
+                        End Using
                     End If
                     mypicturebox.Tag = ImgPath(k)
                     ImageThumbnail.Controls.Add(mypicturebox)
@@ -132,6 +134,8 @@ Public Class ThumbnailControl
 
     Private Sub PictureBox_Click(ByVal sender As Object, ByVal e As EventArgs)
         Try
+            ' Nothing stays selected when the viewer or the load below fails.
+            _Image = Nothing
             Dim thumbnail As PictureBox = CType(sender, PictureBox)
 
             If UseEditor Then
@@ -141,7 +145,7 @@ Public Class ThumbnailControl
                 If Proc IsNot Nothing Then Proc.WaitForExit()
             End If
 
-            ' For PDF and Word files this load fails silently, and the previous selection is kept.
+            ' For PDF and Word files this load fails silently, and no image is selected.
             _Image = System.Drawing.Image.FromFile(thumbnail.Tag)
 
         Catch ex As Exception

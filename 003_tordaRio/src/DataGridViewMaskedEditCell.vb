@@ -36,7 +36,8 @@ Public Class DataGridViewMaskedEditCell
 
     Public Overrides ReadOnly Property ValueType() As System.Type
         Get
-            Return Me.pColumn.ValidatingType
+            ' Read from the owning column, as the grid asks before an edit has set pColumn.
+            Return CType(Me.OwningColumn, DataGridViewMaskedEditColumn).ValidatingType
         End Get
     End Property
 

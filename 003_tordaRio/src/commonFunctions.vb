@@ -194,11 +194,11 @@ Public Class commonFunctions
     Private Function getSystemDateFormat() As String
 
         Dim systemDateFormat As String
-        ' Only the exact pattern "MM/dd/yyyy" counts as "american". Every other short date pattern
-        ' is treated as "indian".
+        ' A pattern with the month before the day, such as "MM/dd/yyyy" or "M/d/yyyy", counts as
+        ' "american". Every other short date pattern is treated as "indian".
         systemDateFormat = System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortDatePattern.ToString()
         Dim dateFormat As String = "indian"
-        If systemDateFormat = "MM/dd/yyyy" Then
+        If systemDateFormat.IndexOf("M") < systemDateFormat.IndexOf("d") Then
             dateFormat = "american"
         End If
         If systemDateFormat = "dd/MM/yyyy" Then
@@ -278,7 +278,8 @@ Public Class commonFunctions
             client.Port = 25
             client.Send(msg)
         Catch ex As Exception
-
+            ' The caller learns that the mail was not sent.
+            Throw
         End Try
 
 
@@ -310,7 +311,8 @@ Public Class commonFunctions
             client.Port = 25
             client.Send(msg)
         Catch ex As Exception
-
+            ' The caller learns that the mail was not sent.
+            Throw
         End Try
 
     End Sub

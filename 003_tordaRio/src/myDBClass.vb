@@ -291,13 +291,12 @@ Public Class myDBClass
 
         'starting from startrec
         If cStartRec > 0 Then
-            ' tmplistCR serves as the skip counter here. The For loop below resets it to the
-            ' column index.
+            ' tmplistCR serves as the skip counter here, and the loop ends once cStartRec rows are
+            ' read. The For loop below resets it to the column index.
             While tmpDR.Read
+                tmplistCR = tmplistCR + 1
                 If tmplistCR >= cStartRec Then
                     Exit While
-                Else
-                    tmplistCR = tmplistCR + 1
                 End If
             End While
         End If
@@ -417,10 +416,9 @@ Public Class myDBClass
         'starting from startrec
         If cStartRec > 0 Then
             While tmpDR.Read
+                tmplistCR = tmplistCR + 1
                 If tmplistCR >= cStartRec Then
                     Exit While
-                Else
-                    tmplistCR = tmplistCR + 1
                 End If
             End While
         End If

@@ -118,6 +118,7 @@ Public Class myRegistry
         ' With False, a missing key is ignored. A key that still has subkeys raises
         ' InvalidOperationException.
         cRegistryKey.DeleteSubKey(inptKey, False)
+        Return True
     End Function
 
     Public Sub Close()
