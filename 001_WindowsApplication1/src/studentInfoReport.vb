@@ -182,8 +182,11 @@ Public Class studentInfoReport
         aForm.ShowDialog()
         refreshGrid()
 
-        DataGridView1.Rows(tempIndex).Selected = True
-        DataGridView1.CurrentCell = DataGridView1.Rows(tempIndex).Cells(0)
+        ' A student deleted in the dialog, or moved to another agent, leaves the list.
+        If tempIndex < DataGridView1.Rows.Count Then
+            DataGridView1.Rows(tempIndex).Selected = True
+            DataGridView1.CurrentCell = DataGridView1.Rows(tempIndex).Cells(0)
+        End If
 
     End Sub
 
