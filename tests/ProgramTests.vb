@@ -169,6 +169,7 @@ Public Class ProgramTests
         Assert.Contains("PtContact", mail.fromCombo.Items.Cast(Of Object)().Select(Function(i) i.ToString()))
         mail.fromCombo.SelectedItem = "PtContact"
         Assert.Equal("pt@mail.example.com", mail.emailFromLabel.Text)
+        mail.ccTextBox.Text &= "extra@mail.example.com"
         Assert.Equal({"Email Notification"}, WithDialogsAnswered(Sub() mail.sendEmailButton.PerformClick()))
         Dim received As String = ""
         For i As Integer = 1 To 20
@@ -179,7 +180,7 @@ Public Class ProgramTests
             End Using
             If received.Contains("END MESSAGE") Then Exit For
         Next
-        For Each expected As String In {"From: ""PtContact"" <pt@mail.example.com>", "To: college@mail.example.com", "Cc: dean@mail.example.com",
+        For Each expected As String In {"From: ""PtContact"" <pt@mail.example.com>", "To: college@mail.example.com", "Cc: dean@mail.example.com, extra@mail.example.com",
                 "Subject: Please find attached Documents for PtMail Student", "900005.zip", Convert.ToBase64String(Text.Encoding.ASCII.GetBytes("zipped scans"))}
             Assert.Contains(expected, received)
         Next

@@ -59,10 +59,10 @@ Public Class sendEmailForm
             message.Attachments.Add(attachment)
             message.To.Add(ToTextBox.Text)
             Dim copy() As String = ccTextBox.Text.Split(";"c)
-            ' Stops before the last piece, which is the empty text after the final ';'. A
-            ' hand-typed CC address without a trailing ';' is therefore dropped.
-            For ij As Integer = 0 To copy.Length - 2
-                message.CC.Add(copy(ij)) 'one address at a time.
+            ' Empty pieces, such as the text after the final ';', are skipped, so a hand-typed
+            ' CC address without a trailing ';' is kept.
+            For ij As Integer = 0 To copy.Length - 1
+                If copy(ij).Trim <> "" Then message.CC.Add(copy(ij)) 'one address at a time.
             Next
             message.From = New System.Net.Mail.MailAddress(frommal, fromCombo.Text)
             message.Subject = subjectTextBox.Text
