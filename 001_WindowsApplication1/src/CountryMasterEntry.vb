@@ -8,7 +8,7 @@ Public Class CountryMasterEntry
     End Sub
 
     Private Sub saveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveButton.Click
-        ' Validate commits an open cell edit and EndEdit the row's, so HasChanges sees them.
+        ' Validate commits an open cell edit and EndEdit the row's edit, so HasChanges sees both.
         Me.Validate()
         CountryMasterBindingSource.EndEdit()
         If (BriterioDataSet.HasChanges) Then

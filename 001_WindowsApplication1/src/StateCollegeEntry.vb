@@ -73,6 +73,14 @@ Public Class StateCollegeEntry
         Return Replace(value, "'", "''")
     End Function
 
+    Private Function sqlNumber(ByVal value As String) As String
+        ' Val reads only the leading number and turns anything else into 0, so "7.5%" saves as
+        ' 7.5 and "abc" as 0; the percent sign is dropped first, as Val takes it for a type
+        ' character. The invariant culture keeps '.' as the decimal mark in the SQL text
+        ' whatever the user's locale.
+        Return Val(value.Replace("%", "")).ToString(System.Globalization.CultureInfo.InvariantCulture)
+    End Function
+
     Private Sub saveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveButton.Click
         Dim strSQL As String = ""
         ' A state is required because the college row is keyed to stateID.
@@ -102,11 +110,7 @@ Public Class StateCollegeEntry
             strSQL = strSQL & sqlText(email5Text.Text) & "','"
             strSQL = strSQL & sqlText(address1Text.Text) & "','"
             strSQL = strSQL & sqlText(address2Text.Text) & "',"
-            ' Val reads only the leading number and turns anything else into 0, so "7.5%" saves as
-            ' 7.5 and "abc" as 0; the percent sign is dropped first, as Val takes it for a type
-            ' character. The invariant culture keeps '.' as the decimal mark in the SQL text
-            ' whatever the user's locale.
-            strSQL = strSQL & Val(CommissionText.Text.Replace("%", "")).ToString(System.Globalization.CultureInfo.InvariantCulture) & ")"
+            strSQL = strSQL & sqlNumber(CommissionText.Text) & ")"
             s = "Record Inserted Successfully......"
         Else
             strSQL = "update collegeMaster set stateID=" & c.getIDOfSelectedItem(stateCombo) & ","
@@ -119,7 +123,7 @@ Public Class StateCollegeEntry
             strSQL = strSQL & "contactEmail5='" & sqlText(email5Text.Text) & "',"
             strSQL = strSQL & "address1='" & sqlText(address1Text.Text) & "',"
             strSQL = strSQL & "address2='" & sqlText(address2Text.Text) & "',"
-            strSQL = strSQL & "commission=" & Val(CommissionText.Text.Replace("%", "")).ToString(System.Globalization.CultureInfo.InvariantCulture)
+            strSQL = strSQL & "commission=" & sqlNumber(CommissionText.Text)
             ' iID must still hold the id loaded by readData, as the update targets that row alone.
             strSQL = strSQL & " where ID=" & iID
         End If
