@@ -45,15 +45,15 @@ Public Class ThumbnailControl
             Dim YPos As Integer = 1
             Dim XPos As Integer = 1
             Dim mypicturebox As PictureBox
-            Dim imagein As String
+            Dim extension As String
 
             'note: the callback data parameter is not used with this callback, so it is a null reference (Nothing in Visual Basic).
             Dim callbackData As IntPtr
 
             For k = 0 To ImgPath.Length - 1
-                imagein = System.IO.Path.GetExtension(ImgPath(k)).ToUpper
+                extension = System.IO.Path.GetExtension(ImgPath(k)).ToUpper
 
-                If imagein = ".BMP" Or imagein = ".JPG" Or imagein = ".GIF" Or imagein = ".PDF" Or imagein = ".DOC" Or imagein = ".DOCX" Then
+                If extension = ".BMP" Or extension = ".JPG" Or extension = ".GIF" Or extension = ".PDF" Or extension = ".DOC" Or extension = ".DOCX" Then
                     ' Tiles step 80 px across and 90 px down. With the default width of 269 the
                     ' wrap is at 169, so each row holds x = 1, 81 and 161.
                     If XPos >= (ImageThumbnail.Width - 100) Then
@@ -75,9 +75,7 @@ Public Class ThumbnailControl
                     mypicturebox.TabIndex = 0
                     mypicturebox.TabStop = False
 
-                    If imagein = ".PDF" Then
-                        Dim folderOfImage As Object
-                        folderOfImage = System.IO.Path.GetDirectoryName(ImgPath(k))
+                    If extension = ".PDF" Then
                         ' The folder path is joined without a separator, so it must end with one.
                         ' Nothing compares equal to "" in VB, so it also falls back.
                         If Me._thumbFolderPath <> "" Then
@@ -85,9 +83,7 @@ Public Class ThumbnailControl
                         Else
                             mypicturebox.Image = System.Drawing.Image.FromFile("C:\images\pdf_icon.png")
                         End If
-                    ElseIf imagein = ".DOC" Or imagein = ".DOCX" Then
-                        Dim folderOfImage As Object
-                        folderOfImage = System.IO.Path.GetDirectoryName(ImgPath(k))
+                    ElseIf extension = ".DOC" Or extension = ".DOCX" Then
                         If Me._thumbFolderPath <> "" Then
                             mypicturebox.Image = System.Drawing.Image.FromFile(_thumbFolderPath & "officeword.png")
                         Else
@@ -123,10 +119,10 @@ Public Class ThumbnailControl
     End Property
 
     ''' <summary>
-    ''' Nothing converts to False, so thumbnail creation is never aborted.
+    ''' Thumbnail creation is never aborted.
     ''' </summary>
     Private Function ThumbNailAbort() As Boolean
-        Return Nothing
+        Return False
     End Function
 
     Private Sub PictureBox_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
