@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.Xml
 Imports System.Net.Mail
 Imports System.IO
@@ -37,8 +36,8 @@ Public Class commonFunctions
 
         Do Until xmlFile.EOF
             If xmlFile.Name = "Name" Then
-                Dim intFld As Object = xmlFile.GetAttribute("category")
-                If intFld = inptStr Then
+                Dim category As Object = xmlFile.GetAttribute("category")
+                If category = inptStr Then
                     Exit Do
                 End If
             End If
@@ -55,7 +54,7 @@ Public Class commonFunctions
                 Dim cWidth As Object = xmlFile.ReadElementString("width")
 
                 ' Each entry is stored as "heading*width".
-                strArr(i) = New String((cHeading & "*") & cWidth)
+                strArr(i) = cHeading & "*" & cWidth
 
                 i += 1
             Else
@@ -81,8 +80,7 @@ Public Class commonFunctions
         Dim tStr As String
         tStr = myArr(0)
         Dim splitStr() As String
-        Dim somesplit() As Char = {CChar("*")}
-        splitStr = tStr.Split(somesplit)
+        splitStr = tStr.Split("*"c)
 
         Dim fulNameStr As String
         ' First and last name are joined with a single space.
@@ -101,8 +99,7 @@ Public Class commonFunctions
         tStr = myArr(0)
 
         Dim splitStr() As String
-        Dim somesplit() As Char = {CChar("*")}
-        splitStr = tStr.Split(somesplit)
+        splitStr = tStr.Split("*"c)
         Return splitStr(0)
 
     End Function
@@ -111,14 +108,14 @@ Public Class commonFunctions
     ''' format has no year.
     ''' </summary>
     Public Function formatDate(ByVal inptStrDate As String) As String
-        Dim somesplit As String() = Split(inptStrDate, "/")
+        Dim dateParts As String() = Split(inptStrDate, "/")
         Dim tDate As String = ""
         Dim myArr(4) As String
-        myArr(0) = somesplit(1)
+        myArr(0) = dateParts(1)
         myArr(1) = "/"
-        myArr(2) = somesplit(0)
+        myArr(2) = dateParts(0)
         myArr(3) = "/"
-        myArr(4) = somesplit(2)
+        myArr(4) = dateParts(2)
         tDate = String.Concat(myArr)
         ' The long date string drops the time part before being turned back into a Date.
         Dim dDate As Date = Date.Parse(tDate).ToLongDateString()
@@ -130,16 +127,16 @@ Public Class commonFunctions
     End Function
     Public Function formatDate(ByVal inptStrDate As String, ByVal inptDateType As String) As String
         'if inptDateType='indian' than converts dd/mm/yyyy to local mm/dd/yyyy
-        Dim somesplit As String() = Split(inptStrDate, "/")
+        Dim dateParts As String() = Split(inptStrDate, "/")
         Dim tDate As String = ""
         ' Any type other than "indian" or "american" leaves tDate empty.
         If inptDateType = "indian" Then
             Dim myArr(4) As String
-            myArr(0) = somesplit(1)
+            myArr(0) = dateParts(1)
             myArr(1) = "/"
-            myArr(2) = somesplit(0)
+            myArr(2) = dateParts(0)
             myArr(3) = "/"
-            myArr(4) = somesplit(2)
+            myArr(4) = dateParts(2)
             tDate = String.Concat(myArr)
 
         End If
@@ -157,17 +154,17 @@ Public Class commonFunctions
         'If inptDateType='american' than converts mm/dd/yyyy to local dd/mm/yyyy 
         'if inptDateType='indian' than converts dd/mm/yyyy to local mm/dd/yyyy
         Dim tDate As String = ""
-        Dim somesplit As String() = Split(inptStrDate, "/")
+        Dim dateParts As String() = Split(inptStrDate, "/")
         Dim sysDateFormat As String
         sysDateFormat = Me.getSystemDateFormat()
         If inptDateType = "indian" Then
             If sysDateFormat = "american" Then
                 Dim myArr(4) As String
-                myArr(0) = somesplit(1)
+                myArr(0) = dateParts(1)
                 myArr(1) = "/"
-                myArr(2) = somesplit(0)
+                myArr(2) = dateParts(0)
                 myArr(3) = "/"
-                myArr(4) = somesplit(2)
+                myArr(4) = dateParts(2)
                 tDate = String.Concat(myArr)
             Else
                 tDate = inptStrDate
@@ -177,11 +174,11 @@ Public Class commonFunctions
         If inptDateType = "american" Then
             If sysDateFormat = "indian" Then
                 Dim myArr(4) As String
-                myArr(0) = somesplit(1)
+                myArr(0) = dateParts(1)
                 myArr(1) = "/"
-                myArr(2) = somesplit(0)
+                myArr(2) = dateParts(0)
                 myArr(3) = "/"
-                myArr(4) = somesplit(2)
+                myArr(4) = dateParts(2)
                 tDate = String.Concat(myArr)
             Else
                 tDate = inptStrDate
@@ -264,7 +261,6 @@ Public Class commonFunctions
     End Function
     Public Sub sendEmail(ByVal inptToAddress As String, ByVal inptFromAddress As String, ByVal inptSubject As String, _
     ByVal inptMsg As String)
-        Dim mClient As New SmtpClient()
         Dim msg As New MailMessage(New MailAddress(inptFromAddress), New MailAddress(inptToAddress))
         Try
             msg.Subject = inptSubject
@@ -287,7 +283,6 @@ Public Class commonFunctions
     Public Sub sendEmail(ByVal inptToAddress() As String, ByVal inptFromAddress As String, ByVal inptSubject As String, _
     ByVal inptMsg As String)
 
-        Dim mClient As New SmtpClient()
         Dim msg As New MailMessage()
         msg.From = New MailAddress(inptFromAddress)
         For Each addr As String In inptToAddress
@@ -351,16 +346,14 @@ Public Class commonFunctions
 
     End Sub
     Public Function getIDOfSelectedItem(ByRef tmpControl As ComboBox) As Integer
-        Dim tmpItemKeyValue As New keyValuePair()
         ' An item must be selected and it must be a keyValuePair. When SelectedIndex is -1 the
         ' lookup throws.
-        tmpItemKeyValue = CType(tmpControl.Items(tmpControl.SelectedIndex), keyValuePair)
+        Dim tmpItemKeyValue As keyValuePair = CType(tmpControl.Items(tmpControl.SelectedIndex), keyValuePair)
 
         Return tmpItemKeyValue.getKey
     End Function
     Public Function getValueOfSelectedItem(ByRef tmpControl As ComboBox) As Integer
-        Dim tmpItemKeyValue As New keyValuePair()
-        tmpItemKeyValue = CType(tmpControl.Items(tmpControl.SelectedIndex), keyValuePair)
+        Dim tmpItemKeyValue As keyValuePair = CType(tmpControl.Items(tmpControl.SelectedIndex), keyValuePair)
 
         Return CInt(tmpItemKeyValue.ToString)
     End Function
@@ -370,8 +363,7 @@ Public Class commonFunctions
         For Each item As Object In tmpControl.Items
 
 
-            Dim tmpItemKeyValue As New keyValuePair()
-            tmpItemKeyValue = CType(tmpControl.Items(count), keyValuePair)
+            Dim tmpItemKeyValue As keyValuePair = CType(tmpControl.Items(count), keyValuePair)
 
             ' The key is compared numerically, so inptValue must convert to a number. If no key
             ' matches, the selection is left unchanged.

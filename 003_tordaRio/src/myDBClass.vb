@@ -266,12 +266,10 @@ Public Class myDBClass
         End If
 
         Dim i As Integer                                  'Record Status
-        Dim tmpQuery As String = ""                         'Selected Query
         Dim tmpDR As OdbcDataReader                           'Data Reader
         Dim tmpCCount As Integer                            'Field Count
         Dim tmplist(10000) As String                        'Array
         Dim tmplistCR As Integer                            'Current Record
-        Dim tmplistTR As Integer                            'Total Record
         Dim dateflag As Integer
         Dim cmd As OdbcCommand
 
@@ -283,11 +281,10 @@ Public Class myDBClass
         'Initialization
         i = 0
         tmpCCount = tmpDR.FieldCount
-        tmplistTR = 0
         tmplistCR = 0
         ' With no rows, slot 0 stays "". VB treats "" as equal to Nothing, so callers see an empty
         ' result.
-        tmplist(i) = New String("")
+        tmplist(i) = ""
 
         'starting from startrec
         If cStartRec > 0 Then
@@ -392,12 +389,10 @@ Public Class myDBClass
         End If
 
         Dim i As Integer                                  'Record Status
-        Dim tmpQuery As String = ""                         'Selected Query
         Dim tmpDR As OleDbDataReader                           'Data Reader
         Dim tmpCCount As Integer                            'Field Count
         Dim tmplist(10000) As String                        'Array
         Dim tmplistCR As Integer                            'Current Record
-        Dim tmplistTR As Integer                            'Total Record
         Dim dateflag As Integer
         Dim cmd As OleDbCommand
 
@@ -409,9 +404,8 @@ Public Class myDBClass
         'Initialization
         i = 0
         tmpCCount = tmpDR.FieldCount
-        tmplistTR = 0
         tmplistCR = 0
-        tmplist(i) = New String("")
+        tmplist(i) = ""
 
         'starting from startrec
         If cStartRec > 0 Then
@@ -496,7 +490,6 @@ Public Class myDBClass
 
         If connectionFlag = False Then Me.Open()
 
-        Dim tmplist(10000) As String                        'Array
         Dim tmpDR As OleDbDataReader
         Dim cmd As OleDbCommand
 
@@ -605,7 +598,7 @@ Public Class myDBClass
         End If
         ' Val reads the leading number, so "42 items" gives 42 and text without a leading number
         ' gives 0.
-        Return Val(getStringFld(inptSQL))
+        Return Val(tmpval)
 
     End Function
 
@@ -722,8 +715,7 @@ Public Class myDBClass
         i = 0
 
         'Code
-        For Each tmSpval As String In tmplist
-            tmpval = tmSpval
+        For Each tmpval In tmplist
             ' Ends at the first unused slot, and at once for an empty result.
             If tmpval = Nothing Then Exit For
             tmpsplit = Split(tmpval, "*")
@@ -761,8 +753,7 @@ Public Class myDBClass
         i = 0
 
         'Code
-        For Each tmSpval As String In tmplist
-            tmpval = tmSpval
+        For Each tmpval In tmplist
             If tmpval = Nothing Then Exit For
             tmpsplit = Split(tmpval, "*")
             If tmpsplit.Length = 1 Then tmpControl.Items.Add(tmpsplit(0))
@@ -803,8 +794,7 @@ Public Class myDBClass
         i = 0
 
         'Code
-        For Each tmSpval As String In tmplist
-            tmpval = tmSpval
+        For Each tmpval In tmplist
             If tmpval = Nothing Then Exit For
             tmpsplit = Split(tmpval, "*")
             If tmpsplit.Length = 1 Then tmpControl.Items.Add(tmpsplit(0))
@@ -844,15 +834,13 @@ Public Class myDBClass
         Dim strOutput() As String
         Dim index As Integer = 0
         Dim cVal As String
-        Dim readOnlyFlag As Boolean = inptReadOnly
 
-        If readOnlyFlag Then
+        If inptReadOnly Then
             inptGridControl.ReadOnly = True
         Else
             inptGridControl.ReadOnly = False
         End If
 
-        Dim val As Integer = 0
         Dim SNo As Integer = 1
         strOutput = Me.runQuery(inptSQL)
         For Each cVal In strOutput
