@@ -18,7 +18,7 @@ Public Class CountryMasterEntry
     End Sub
 
     Private Sub deleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles deleteButton.Click
-        Dim MsgBoxVar As New MsgBoxResult
+        Dim MsgBoxVar As MsgBoxResult
         MsgBoxVar = MsgBox("Are You Sure that you Want to delete the Row?", MsgBoxStyle.YesNo, "Confirm dialog")
         If (MsgBoxVar = MsgBoxResult.Yes) Then
             ' The blank new-row placeholder cannot be removed, so it is skipped.

@@ -20,7 +20,7 @@ Public Class InvalidPassportNoStudentList
     End Sub
 
     Private Sub InvalidPassportNoStudentList_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        If (e.KeyChar) = Chr(27) Then
+        If e.KeyChar = ChrW(Keys.Escape) Then
             Me.Close()
         End If
     End Sub

@@ -6,7 +6,7 @@ Public Class LoginForm
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
         Dim bcf As New briterioCommonFunctions
-        Dim pwd As String = bcf.getPassowrd(UsernameTextBox.Text)
+        Dim pwd As String = bcf.getPassword(UsernameTextBox.Text)
         If pwd <> "" AndAlso pwd = PasswordTextBox.Text Then
             mainForm.userTypeLabel.Text = bcf.getUserAccessLevel(UsernameTextBox.Text)
             Me.Close()

@@ -28,7 +28,7 @@ Public Class StateCollegeEntry
         ' An empty state list after the refill means the country has no states yet, so focus goes
         ' back to the country.
         If stateCombo.Text = "" Then
-            MsgBox("No State available for the Country " & countryCombo.Text & Chr(13) & Chr(10) & " Please add State before Adding college", MsgBoxStyle.Critical, "College Info")
+            MsgBox("No State available for the Country " & countryCombo.Text & vbCrLf & " Please add State before Adding college", MsgBoxStyle.Critical, "College Info")
             countryCombo.Focus()
         End If
         myDB.close()
@@ -96,7 +96,6 @@ Public Class StateCollegeEntry
         End If
         Dim c As New tordaRio.commonFunctions
         Dim stateID As Integer = c.getIDOfSelectedItem(stateCombo)
-        Dim s As String = ""
         ' The button caption decides between insert and update: readData sets it to "Update" and
         ' clearForm sets it back to "Save".
         If saveButton.Text = "Save" Then
@@ -111,7 +110,6 @@ Public Class StateCollegeEntry
             strSQL = strSQL & sqlText(address1Text.Text) & "','"
             strSQL = strSQL & sqlText(address2Text.Text) & "',"
             strSQL = strSQL & sqlNumber(CommissionText.Text) & ")"
-            s = "Record Inserted Successfully......"
         Else
             strSQL = "update collegeMaster set stateID=" & c.getIDOfSelectedItem(stateCombo) & ","
             strSQL = strSQL & "collegeName='" & sqlText(collegeText.Text) & "',"

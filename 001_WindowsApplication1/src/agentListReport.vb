@@ -1,7 +1,7 @@
 Public Class agentListReport
     Private Sub agentListReport_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        ' Chr(27) is Esc. KeyPreview lets the form see the key before the focused control does.
-        If e.KeyChar = Chr(27) Then
+        ' KeyPreview lets the form see Esc before the focused control does.
+        If e.KeyChar = ChrW(Keys.Escape) Then
             Me.Close()
         End If
     End Sub

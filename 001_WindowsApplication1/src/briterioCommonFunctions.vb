@@ -13,10 +13,10 @@ Public Class briterioCommonFunctions
         mydb.close()
     End Function
 
-    Public Function getPassowrd(ByVal uid As String) As String
+    Public Function getPassword(ByVal uid As String) As String
         Dim sql As String = "SELECT password FROM users where username='" & Replace(uid, "'", "''") & "'"
         Dim mydb As New tordaRio.myDBClass("users")
-        getPassowrd = mydb.getStringFld(sql)
+        getPassword = mydb.getStringFld(sql)
         mydb.close()
     End Function
 

@@ -111,14 +111,12 @@ Public Class collegeCommissionReport
         Dim rowParts() As String
 
         Dim sDate As String
-        Dim rowNumber As Integer
         Dim totSessionFee As Integer = 0
         Dim totSessionFeePaid As Integer = 0
         Dim totCommission As Double = 0
         Dim row, sessionFee, sessionFeePaid As Integer
         Dim commissionForSession As Double
         Dim c As String
-        rowNumber = 0
         For Each c In myRows
 
             ' A Nothing entry ends the loop, so any rows after it are ignored.

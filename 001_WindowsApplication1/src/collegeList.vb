@@ -7,8 +7,7 @@ Public Class CollegeList
     Dim myDataGridViewPrinter
 
     Private Sub CollegeList_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        ' Chr(27) is the Escape key.
-        If (e.KeyChar) = Chr(27) Then
+        If e.KeyChar = ChrW(Keys.Escape) Then
             Me.Close()
         End If
     End Sub
@@ -84,7 +83,7 @@ Public Class CollegeList
         ' the printer defaults do not replace them.
         PrintDocument1.DefaultPageSettings.Margins = New Margins(10, 10, 10, 10)
 
-        Dim dlgResult As New DialogResult
+        Dim dlgResult As DialogResult
 
         dlgResult = MessageBox.Show("Do you want the report to be centered on the page", "InvoiceManager - Center on Page", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 

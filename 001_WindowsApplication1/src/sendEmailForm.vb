@@ -37,14 +37,13 @@ Public Class sendEmailForm
         Dim fileName As String
         Dim errFlag As Boolean = False
         Dim errMsg As String = ""
-        Dim cFuncs As commonFunctions = New commonFunctions
         Dim myReg As New myRegistry
         myReg.cAppName = "briterio"
         ' This is filled only when a sender is picked in fromCombo. If it is empty, MailAddress
         ' throws and the error is reported below.
-        Dim frommal As String = emailFromLabel.Text
-        Dim hoste As Object = myReg.ReadValueString("emailHost")
-        Dim password As Object = myReg.ReadValueString("emailPwd")
+        Dim fromMail As String = emailFromLabel.Text
+        Dim host As String = myReg.ReadValueString("emailHost")
+        Dim password As String = myReg.ReadValueString("emailPwd")
 
         Try
 
@@ -64,7 +63,7 @@ Public Class sendEmailForm
             For ij As Integer = 0 To copy.Length - 1
                 If copy(ij).Trim <> "" Then message.CC.Add(copy(ij)) 'one address at a time.
             Next
-            message.From = New System.Net.Mail.MailAddress(frommal, fromCombo.Text)
+            message.From = New System.Net.Mail.MailAddress(fromMail, fromCombo.Text)
             message.Subject = subjectTextBox.Text
             message.Body = msgTextBox.Text
             message.Priority = System.Net.Mail.MailPriority.High
@@ -74,12 +73,12 @@ Public Class sendEmailForm
             Dim smtp As New System.Net.Mail.SmtpClient
 
             '/ set mail host or the servers address
-            smtp.Host = CStr(hoste)
+            smtp.Host = host
             smtp.UseDefaultCredentials = False
             ' The timeout is in milliseconds, so 400000 is 400 seconds.
             smtp.Timeout = 400000
             ' The sender's address is the login on the mail server.
-            smtp.Credentials = New System.Net.NetworkCredential(frommal, CStr(password))
+            smtp.Credentials = New System.Net.NetworkCredential(fromMail, password)
             smtp.Port = 25
             smtp.Send(message)
 

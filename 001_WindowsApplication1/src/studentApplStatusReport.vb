@@ -1,8 +1,4 @@
 Imports System.Drawing.Printing
-Imports tordaRio.commonFunctions
-Imports tordaRio.myRegistry
-Imports tordaRio.DataGridViewPrinter
-Imports tordaRio.myDBClass
 Public Class studentApplStatusReport
 
     ''' <summary>
@@ -21,8 +17,8 @@ Public Class studentApplStatusReport
     Dim defaultCondition As String = ""
 
     Private Sub studentApplStatusReport_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        ' Chr(27) is Escape. KeyPreview lets the form see it even while the grid has focus.
-        If e.KeyChar = Chr(27) Then
+        ' KeyPreview lets the form see Escape even while the grid has focus.
+        If e.KeyChar = ChrW(Keys.Escape) Then
             Me.Close()
         End If
 
@@ -162,7 +158,7 @@ Public Class studentApplStatusReport
                 ' many were removed.
                 Dim numrows As Integer = myobj.insertQuery("delete from studentApplDetail where studentID=" & Id)
                 myobj.close()
-                MsgBox("Record Deletion" + Chr(13) + "No. OF Student Application Record Deleted=" & numrows, MsgBoxStyle.Information, "Transaction Deletion")
+                MsgBox("Record Deletion" & vbCr & "No. OF Student Application Record Deleted=" & numrows, MsgBoxStyle.Information, "Transaction Deletion")
                 Call refreshGrid()
             End If
         End If
@@ -263,9 +259,9 @@ Public Class studentApplStatusReport
 
     Private Sub DataGridView1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
 
-        ' Only keys from Chr(65) to Chr(122) jump the selection to the first row whose student
+        ' Only keys from "A" to "z" jump the selection to the first row whose student
         ' name starts with that letter, ignoring case.
-        If e.KeyChar >= Chr(65) And e.KeyChar <= Chr(122) Then
+        If e.KeyChar >= "A" And e.KeyChar <= "z" Then
             Dim xs As String = e.KeyChar
             Dim s As String
 

@@ -1,6 +1,3 @@
-Imports System
-Imports System.Data.DataTable
-Imports System.Data.OleDb
 Imports System.IO
 Imports tordaRio
 
@@ -9,7 +6,7 @@ Public Class StudentControlCenter
     Public modifyFlag As Boolean = False
     Dim iselFromLookup As Boolean = False
     Dim iReadStatus As Boolean
-    Private Sub StudenControlCenter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub StudentControlCenter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim iComObj As New tordaRio.commonFunctions
         Dim iDBObj As myDBClass
         saveButton.Enabled = False
@@ -37,7 +34,7 @@ Public Class StudentControlCenter
             IDText.Text = iID
             TabControl1.TabPages(1).Enabled = True
             iComObj.selectComboItemForValue(studentNameComboBox, iID)
-            Call readAdressInfo(iID)
+            Call readAddressInfo(iID)
             Call readAppDetails(iID)
             Call readStatus(iID)
             Call refreshScanGrid(iID)
@@ -52,7 +49,7 @@ Public Class StudentControlCenter
         iDBObj.close()
 
     End Sub
-    Private Sub readAdressInfo(ByVal inptID As Integer)
+    Private Sub readAddressInfo(ByVal inptID As Integer)
         If iID = 0 Then
             Exit Sub
         End If
@@ -312,7 +309,6 @@ Public Class StudentControlCenter
     End Sub
 
     Private Sub studentNameComboBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles studentNameComboBox.Leave
-        Dim iComObj As New commonFunctions
         If studentNameComboBox.SelectedIndex = -1 Then
             MsgBox("Please Select the Student Name using <Enter> Key", MsgBoxStyle.Information, "Invalid Key")
             studentNameComboBox.Focus()
@@ -331,7 +327,7 @@ Public Class StudentControlCenter
         End If
         Call clearForm()
         IDText.Text = iID
-        readAdressInfo(iID)
+        readAddressInfo(iID)
         readAppDetails(iID)
         readStatus(iID)
         refreshScanGrid(iID)
@@ -367,20 +363,18 @@ Public Class StudentControlCenter
         Call refreshThumbnails(iID)
     End Sub
     Private Sub addImage(ByVal inptID As String)
-        Dim iExt As String
         Dim iZipPath As String
         Dim iFilename As String
         Dim iCopytoPath As String
-        Dim iCOmObj As New commonFunctions
+        Dim iComObj As New commonFunctions
         picFileDialog.Multiselect = True
         picFileDialog.Filter = "All Picture files|*.jpg;*.gif;*.BMP;*.PDF;*.DOC;*.DOCX|JPEG (*.jpg)|*.jpg|Bitmap (*.BMP)|*.BMP|PDF (*.PDF)|*.PDF|Documents (*.DOC)|*.DOC;*.DOCX"
         If picFileDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            iExt = Path.GetExtension(picFileDialog.FileName)
             Dim iFiles() As String = picFileDialog.FileNames
             For Each iFilename In iFiles
                 iCopytoPath = My.Application.Info.DirectoryPath & "\Images\" & inptID & "\"
                 iZipPath = iCopytoPath & Path.GetFileName(iFilename)
-                iCOmObj.copyFile(iFilename, iCopytoPath)
+                iComObj.copyFile(iFilename, iCopytoPath)
                 Call saveStudentScanInfo(iZipPath, False)
             Next
 
@@ -438,13 +432,11 @@ Public Class StudentControlCenter
             iZip.Compress(inptFiles, iZipPath & iZipfilename)
         Catch ex As Exception
             MsgBox(ex.ToString, MsgBoxStyle.Critical, "Zip Error")
-            iZip = Nothing
             Return False
         End Try
         If Not inptSilent Then
             MsgBox("File Compression Completed..." & vbCr & iZipfilename & " Created in Folder : " & iZipPath, MsgBoxStyle.Information, "Zipping Files ")
         End If
-        iZip = Nothing
         Return True
 
     End Function
@@ -470,7 +462,6 @@ Public Class StudentControlCenter
     End Function
 
     Private Sub deleteSelImagesButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles deleteSelImagesButton.Click
-        Dim iFilename(50) As String
         Dim i As Integer
         Dim iSno As Integer
         Dim iComObj As commonFunctions
@@ -546,7 +537,7 @@ Public Class StudentControlCenter
         End If
         Call clearForm()
         IDText.Text = iID
-        readAdressInfo(iID)
+        readAddressInfo(iID)
         readAppDetails(iID)
         readStatus(iID)
         refreshScanGrid(iID)

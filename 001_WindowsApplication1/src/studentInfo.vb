@@ -105,7 +105,6 @@ Public Class studentInfo
         clearForm()
 
         Dim myDB As New tordaRio.myDBClass("briterio")
-        Dim cmn As New commonFunctions
 
         myDB.fillDropList("select countryName from countrymaster", countryCombo)
         myDB.fillDropList("select id,agentName from agentmaster", agentCombo, True)
@@ -190,12 +189,12 @@ Public Class studentInfo
 
     End Sub
 
-    Private Sub btnExit_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles exitButton.MouseEnter
+    Private Sub exitButton_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles exitButton.MouseEnter
         ' Lets the name box lose focus to Exit without the empty-name message.
         IsExiting = True
     End Sub
 
-    Private Sub btnExit_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles exitButton.MouseLeave
+    Private Sub exitButton_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles exitButton.MouseLeave
         IsExiting = False
     End Sub
 
@@ -322,7 +321,7 @@ Public Class studentInfo
     Private Sub deleteStudent(ByVal inptID As Integer)
 
         Dim cmn As New commonFunctions
-        Dim xQuery As Object
+        Dim xQuery As String
         If cmn.confirmMsg("Do You Want To delete Complete Student Record?") Then
             Dim myDB As New tordaRio.myDBClass("briterio")
             ' The student row and all its education rows are removed by the same ID.
@@ -337,7 +336,6 @@ Public Class studentInfo
     End Sub
 
     Private Sub ReadEducation(ByVal inptID As Integer)
-        Dim cmn As New commonFunctions
         Dim myDB As New tordaRio.myDBClass("briterio")
         Dim xQuery As String
 
@@ -351,16 +349,12 @@ Public Class studentInfo
 
     Private Sub saveEducationInfo(ByVal inptID As Integer)
         Dim myDB As New tordaRio.myDBClass("briterio")
-        Dim xQuery As Object
+        Dim xQuery As String
         Dim rowCount As Integer
-        Dim cellVal As Integer
         xQuery = "delete from studentEducation where studentID=" & inptID
         myDB.insertQuery(xQuery)
         xQuery = ""
 
-        rowCount = 0
-        cellVal = 0
-        Dim classDesc As String = ""
         rowCount = 0
 
         ' Rows 0 to 4 are read and any later row is ignored. A row whose Class cell is empty is
@@ -382,12 +376,11 @@ Public Class studentInfo
     End Sub
 
     Private Sub addBlankRowsToGrid()
-        Dim newRow As Int32
         Dim r As Integer
         ' Adds rows until Rows.Count reaches 5. With 2 rows it adds 3 (r = 2, 3, 4); with 5 or
         ' more it adds none. saveEducationInfo reads indexes 0 to 4, so five rows must exist.
         For r = DataGridView1.Rows.Count To 4
-            newRow = DataGridView1.Rows.Add()
+            DataGridView1.Rows.Add()
         Next
     End Sub
 

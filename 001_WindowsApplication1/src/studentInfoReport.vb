@@ -7,10 +7,8 @@ Public Class studentInfoReport
     Public agentID As Integer = 0
     Private Sub studentInfoReport_KeyPress(ByVal sender As Object, _
       ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        Dim intAsCharacter As Integer = AscW(e.KeyChar) ' Convert keyChar to int 
-
-        ' 27 is Escape. KeyPreview is on, so the form sees the key before the grid does.
-        If intAsCharacter = 27 Then
+        ' KeyPreview is on, so the form sees Escape before the grid does.
+        If e.KeyChar = ChrW(Keys.Escape) Then
             Me.Close()
         End If
     End Sub

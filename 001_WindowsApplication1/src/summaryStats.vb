@@ -1,7 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports System.data.sqlClient
-Imports intuitiveComponents
 Imports tordaRio
 
 ''' <summary>
