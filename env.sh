@@ -2,4 +2,4 @@
 # the DSNs of the project's odbc.ini.
 export LANG=en_GB.UTF-8
 export MONO_IOMAP=all
-export ODBCINI="$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)/001_WindowsApplication1/src/db/odbc.ini"
+export ODBCINI="$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)/WindowsApplication1/src/db/odbc.ini"

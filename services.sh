@@ -21,7 +21,7 @@ for db in briterio users; do
   if ! psql -h 127.0.0.1 -p 5433 -U postgres -Atc "select 1 from pg_database where datname='$db'" | grep -q 1; then
     createdb -h 127.0.0.1 -p 5433 -U postgres "$db"
     schema=schema.sql; [ "$db" = users ] && schema=users.sql
-    psql -q -v ON_ERROR_STOP=1 -h 127.0.0.1 -p 5433 -U postgres -d "$db" -f "$here/001_WindowsApplication1/src/db/$schema" -f "$here/stubs/jet_functions.sql"
+    psql -q -v ON_ERROR_STOP=1 -h 127.0.0.1 -p 5433 -U postgres -d "$db" -f "$here/WindowsApplication1/src/db/$schema" -f "$here/stubs/jet_functions.sql"
   fi
 done
 

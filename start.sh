@@ -4,6 +4,6 @@ set -e
 cd "$(dirname "$0")"
 bash services.sh
 . ./env.sh
-dotnet build 001_WindowsApplication1/src/WindowsApplication1.vbproj -nologo -v q
-cd 001_WindowsApplication1/src/bin/Debug/net48
+dotnet build WindowsApplication1/src/WindowsApplication1.vbproj -nologo -v q
+cd WindowsApplication1/src/bin/Debug/net48
 exec mono WindowsApplication1.exe
